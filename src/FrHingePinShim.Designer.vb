@@ -1,0 +1,205 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrHingePinShim
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.RCCarDataSet = New RCRollCentreV162.RCCarDataSet()
+        Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnAdd = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.lblChassisName = New System.Windows.Forms.Label()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.BtnDraw = New System.Windows.Forms.Button()
+        Me.FrSuspensionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FrSuspensionTableAdapter = New RCRollCentreV162.RCCarDataSetTableAdapters.FrSuspensionTableAdapter()
+        Me.TableAdapterManager = New RCRollCentreV162.RCCarDataSetTableAdapters.TableAdapterManager()
+        Me.FrHingePinShimTableAdapter = New RCRollCentreV162.RCCarDataSetTableAdapters.FrHingePinShimTableAdapter()
+        Me.FrHingePinShimBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FrHingePinShimDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FrSuspensionFrHingePinShimBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        CType(Me.RCCarDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FrSuspensionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FrHingePinShimBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FrHingePinShimDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FrSuspensionFrHingePinShimBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'RCCarDataSet
+        '
+        Me.RCCarDataSet.DataSetName = "RCCarDataSet"
+        Me.RCCarDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Location = New System.Drawing.Point(12, 211)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(75, 23)
+        Me.btnDelete.TabIndex = 3
+        Me.btnDelete.Text = "Delete"
+        Me.btnDelete.UseVisualStyleBackColor = True
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Location = New System.Drawing.Point(173, 205)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(75, 34)
+        Me.btnAdd.TabIndex = 4
+        Me.btnAdd.Text = "Save and Exit"
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Location = New System.Drawing.Point(248, 205)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 34)
+        Me.btnCancel.TabIndex = 5
+        Me.btnCancel.Text = "Exit without Saving"
+        Me.btnCancel.UseVisualStyleBackColor = True
+        '
+        'lblChassisName
+        '
+        Me.lblChassisName.AutoSize = True
+        Me.lblChassisName.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblChassisName.Location = New System.Drawing.Point(12, 18)
+        Me.lblChassisName.Name = "lblChassisName"
+        Me.lblChassisName.Size = New System.Drawing.Size(45, 13)
+        Me.lblChassisName.TabIndex = 6
+        Me.lblChassisName.Text = "Label1"
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox2.Location = New System.Drawing.Point(173, 44)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(150, 150)
+        Me.PictureBox2.TabIndex = 7
+        Me.PictureBox2.TabStop = False
+        '
+        'BtnDraw
+        '
+        Me.BtnDraw.Location = New System.Drawing.Point(248, 15)
+        Me.BtnDraw.Name = "BtnDraw"
+        Me.BtnDraw.Size = New System.Drawing.Size(75, 23)
+        Me.BtnDraw.TabIndex = 8
+        Me.BtnDraw.Text = "ReDraw"
+        Me.BtnDraw.UseVisualStyleBackColor = True
+        '
+        'FrSuspensionBindingSource
+        '
+        Me.FrSuspensionBindingSource.DataMember = "FrSuspension"
+        Me.FrSuspensionBindingSource.DataSource = Me.RCCarDataSet
+        '
+        'FrSuspensionTableAdapter
+        '
+        Me.FrSuspensionTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.ChassisTableAdapter = Nothing
+        Me.TableAdapterManager.FrHingePinShimTableAdapter = Me.FrHingePinShimTableAdapter
+        Me.TableAdapterManager.FrInnerCamberTableAdapter = Nothing
+        Me.TableAdapterManager.FrOuterCamberTableAdapter = Nothing
+        Me.TableAdapterManager.FrSuspensionTableAdapter = Me.FrSuspensionTableAdapter
+        Me.TableAdapterManager.RrHingePinShimTableAdapter = Nothing
+        Me.TableAdapterManager.RrInnerCamberTableAdapter = Nothing
+        Me.TableAdapterManager.RrOuterCamberTableAdapter = Nothing
+        Me.TableAdapterManager.RrSuspensionTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = RCRollCentreV162.RCCarDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'FrHingePinShimTableAdapter
+        '
+        Me.FrHingePinShimTableAdapter.ClearBeforeFill = True
+        '
+        'FrHingePinShimBindingSource
+        '
+        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
+        Me.FrHingePinShimBindingSource.DataSource = Me.FrSuspensionBindingSource
+        '
+        'FrHingePinShimDataGridView
+        '
+        Me.FrHingePinShimDataGridView.AutoGenerateColumns = False
+        Me.FrHingePinShimDataGridView.BackgroundColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.FrHingePinShimDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.FrHingePinShimDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13})
+        Me.FrHingePinShimDataGridView.DataSource = Me.FrSuspensionFrHingePinShimBindingSource
+        Me.FrHingePinShimDataGridView.Location = New System.Drawing.Point(15, 44)
+        Me.FrHingePinShimDataGridView.Name = "FrHingePinShimDataGridView"
+        Me.FrHingePinShimDataGridView.Size = New System.Drawing.Size(152, 150)
+        Me.FrHingePinShimDataGridView.TabIndex = 9
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "ShimThk"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "ShimThk"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.Width = 80
+        '
+        'FrSuspensionFrHingePinShimBindingSource
+        '
+        Me.FrSuspensionFrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
+        Me.FrSuspensionFrHingePinShimBindingSource.DataSource = Me.FrSuspensionBindingSource
+        '
+        'FrHingePinShim
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(334, 246)
+        Me.Controls.Add(Me.FrHingePinShimDataGridView)
+        Me.Controls.Add(Me.BtnDraw)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.lblChassisName)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnAdd)
+        Me.Controls.Add(Me.btnDelete)
+        Me.Name = "FrHingePinShim"
+        Me.Text = "Front Hinge Pin Shims"
+        CType(Me.RCCarDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FrSuspensionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FrHingePinShimBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FrHingePinShimDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FrSuspensionFrHingePinShimBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RCCarDataSet As RCRollCentreV162.RCCarDataSet
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents lblChassisName As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents BtnDraw As System.Windows.Forms.Button
+    Friend WithEvents FrSuspensionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FrSuspensionTableAdapter As RCRollCentreV162.RCCarDataSetTableAdapters.FrSuspensionTableAdapter
+    Friend WithEvents TableAdapterManager As RCRollCentreV162.RCCarDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents FrHingePinShimTableAdapter As RCRollCentreV162.RCCarDataSetTableAdapters.FrHingePinShimTableAdapter
+    Friend WithEvents FrHingePinShimBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FrHingePinShimDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents FrSuspensionFrHingePinShimBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
