@@ -136,8 +136,8 @@ Partial Class FrHingePinShim
         '
         'FrHingePinShimBindingSource
         '
-        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         Me.FrHingePinShimBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         '
         'FrHingePinShimDataGridView
         '
@@ -145,7 +145,6 @@ Partial Class FrHingePinShim
         Me.FrHingePinShimDataGridView.BackgroundColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.FrHingePinShimDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FrHingePinShimDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13})
-        Me.FrHingePinShimDataGridView.DataSource = Me.FrSuspensionFrHingePinShimBindingSource
         Me.FrHingePinShimDataGridView.Location = New System.Drawing.Point(15, 44)
         Me.FrHingePinShimDataGridView.Name = "FrHingePinShimDataGridView"
         Me.FrHingePinShimDataGridView.Size = New System.Drawing.Size(152, 150)
@@ -160,8 +159,8 @@ Partial Class FrHingePinShim
         '
         'FrSuspensionFrHingePinShimBindingSource
         '
-        Me.FrSuspensionFrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         Me.FrSuspensionFrHingePinShimBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrSuspensionFrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         '
         'FrHingePinShim
         '

@@ -33,6 +33,9 @@ Public Class FrHingePinShim
             ListPosn = ListPosn + 1
             X = Me.RCCarDataSet.FrSuspension(ListPosn)
         Loop
+        ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
+        ' given its binding source here, after Fill, and not in InitializeComponent.
+        Me.FrHingePinShimDataGridView.DataSource = Me.FrSuspensionFrHingePinShimBindingSource
 
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click

@@ -79,8 +79,8 @@ Partial Class FrInnerCamb
         '
         'FrInnerCamberBindingSource
         '
-        Me.FrInnerCamberBindingSource.DataMember = "FrSuspension_FrInnerCamber"
         Me.FrInnerCamberBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrInnerCamberBindingSource.DataMember = "FrSuspension_FrInnerCamber"
         '
         'FrInnerCamberDataGridView
         '
@@ -91,7 +91,6 @@ Partial Class FrInnerCamb
         Me.FrInnerCamberDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.FrInnerCamberDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FrInnerCamberDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
-        Me.FrInnerCamberDataGridView.DataSource = Me.FrInnerCamberBindingSource
         Me.FrInnerCamberDataGridView.Location = New System.Drawing.Point(12, 44)
         Me.FrInnerCamberDataGridView.MultiSelect = False
         Me.FrInnerCamberDataGridView.Name = "FrInnerCamberDataGridView"

@@ -34,6 +34,9 @@ Public Class FrInnerCamb
             i += 1
             rCR = Me.RCCarDataSet.FrSuspension(i)
         End While
+        ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
+        ' given its binding source here, after Fill, and not in InitializeComponent.
+        Me.FrInnerCamberDataGridView.DataSource = Me.FrInnerCamberBindingSource
 
     End Sub
 

@@ -135,8 +135,8 @@ Partial Class FrOuterCamb
         '
         'FrOuterCamberBindingSource
         '
-        Me.FrOuterCamberBindingSource.DataMember = "FrSuspension_FrOuterCamber"
         Me.FrOuterCamberBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrOuterCamberBindingSource.DataMember = "FrSuspension_FrOuterCamber"
         '
         'FrOuterCamberDataGridView
         '
@@ -144,7 +144,6 @@ Partial Class FrOuterCamb
         Me.FrOuterCamberDataGridView.BackgroundColor = System.Drawing.SystemColors.ButtonHighlight
         Me.FrOuterCamberDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FrOuterCamberDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14})
-        Me.FrOuterCamberDataGridView.DataSource = Me.FrOuterCamberBindingSource
         Me.FrOuterCamberDataGridView.Location = New System.Drawing.Point(12, 44)
         Me.FrOuterCamberDataGridView.Name = "FrOuterCamberDataGridView"
         Me.FrOuterCamberDataGridView.Size = New System.Drawing.Size(227, 150)

@@ -27,6 +27,9 @@ Public Class FrOuterCamb
             RowCount += 1
             curRecord = RCCarDataSet.FrSuspension(RowCount)
         End While
+        ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
+        ' given its binding source here, after Fill, and not in InitializeComponent.
+        Me.FrOuterCamberDataGridView.DataSource = Me.FrOuterCamberBindingSource
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click

@@ -542,8 +542,8 @@ Partial Class Main
         '
         'SuspensionBindingSource
         '
-        Me.SuspensionBindingSource.DataMember = "Chassis_FrSuspension"
         Me.SuspensionBindingSource.DataSource = Me.ChassisBindingSource
+        Me.SuspensionBindingSource.DataMember = "Chassis_FrSuspension"
         '
         'Label27
         '
@@ -1462,13 +1462,13 @@ Partial Class Main
         '
         'RrSuspensionBindingSource
         '
-        Me.RrSuspensionBindingSource.DataMember = "Chassis_RrSuspension"
         Me.RrSuspensionBindingSource.DataSource = Me.ChassisBindingSource
+        Me.RrSuspensionBindingSource.DataMember = "Chassis_RrSuspension"
         '
         'FrSuspensionBindingSource
         '
-        Me.FrSuspensionBindingSource.DataMember = "Chassis_FrSuspension"
         Me.FrSuspensionBindingSource.DataSource = Me.ChassisBindingSource
+        Me.FrSuspensionBindingSource.DataMember = "Chassis_FrSuspension"
         '
         'SuspID
         '
@@ -1504,8 +1504,8 @@ Partial Class Main
         '
         'FrHingePinShimBindingSource
         '
-        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         Me.FrHingePinShimBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         '
         'FrHingePinShimTableAdapter
         '
@@ -1513,8 +1513,8 @@ Partial Class Main
         '
         'FrInnerCamberBindingSource
         '
-        Me.FrInnerCamberBindingSource.DataMember = "FrSuspension_FrInnerCamber"
         Me.FrInnerCamberBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrInnerCamberBindingSource.DataMember = "FrSuspension_FrInnerCamber"
         '
         'FrInnerCamberTableAdapter
         '
@@ -1522,8 +1522,8 @@ Partial Class Main
         '
         'FrOuterCamberBindingSource
         '
-        Me.FrOuterCamberBindingSource.DataMember = "FrSuspension_FrOuterCamber"
         Me.FrOuterCamberBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrOuterCamberBindingSource.DataMember = "FrSuspension_FrOuterCamber"
         '
         'FrOuterCamberTableAdapter
         '
@@ -1531,8 +1531,8 @@ Partial Class Main
         '
         'RrHingePinShimBindingSource
         '
-        Me.RrHingePinShimBindingSource.DataMember = "RrSuspension_RrHingePinShim"
         Me.RrHingePinShimBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrHingePinShimBindingSource.DataMember = "RrSuspension_RrHingePinShim"
         '
         'RrHingePinShimTableAdapter
         '
@@ -1540,8 +1540,8 @@ Partial Class Main
         '
         'RrInnerCamberBindingSource
         '
-        Me.RrInnerCamberBindingSource.DataMember = "RrSuspension_RrInnerCamber"
         Me.RrInnerCamberBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrInnerCamberBindingSource.DataMember = "RrSuspension_RrInnerCamber"
         '
         'RrInnerCamberTableAdapter
         '
@@ -1549,8 +1549,8 @@ Partial Class Main
         '
         'RrOuterCamberBindingSource
         '
-        Me.RrOuterCamberBindingSource.DataMember = "RrSuspension_RrOuterCamber"
         Me.RrOuterCamberBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrOuterCamberBindingSource.DataMember = "RrSuspension_RrOuterCamber"
         '
         'RrOuterCamberTableAdapter
         '

@@ -414,13 +414,13 @@ Partial Class NewChassis
         '
         'FrSuspensionBindingSource
         '
-        Me.FrSuspensionBindingSource.DataMember = "Chassis_FrSuspension"
         Me.FrSuspensionBindingSource.DataSource = Me.ChassisBindingSource
+        Me.FrSuspensionBindingSource.DataMember = "Chassis_FrSuspension"
         '
         'RrSuspensionBindingSource
         '
-        Me.RrSuspensionBindingSource.DataMember = "Chassis_RrSuspension"
         Me.RrSuspensionBindingSource.DataSource = Me.ChassisBindingSource
+        Me.RrSuspensionBindingSource.DataMember = "Chassis_RrSuspension"
         '
         'grpboxRrSusp
         '
@@ -1175,8 +1175,8 @@ Partial Class NewChassis
         '
         'FrHingePinShimBindingSource
         '
-        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         Me.FrHingePinShimBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrHingePinShimBindingSource.DataMember = "FrSuspension_FrHingePinShim"
         '
         'FrHingePinShimTableAdapter
         '
@@ -1184,8 +1184,8 @@ Partial Class NewChassis
         '
         'FrInnerCamberBindingSource
         '
-        Me.FrInnerCamberBindingSource.DataMember = "FrSuspension_FrInnerCamber"
         Me.FrInnerCamberBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrInnerCamberBindingSource.DataMember = "FrSuspension_FrInnerCamber"
         '
         'FrInnerCamberTableAdapter
         '
@@ -1193,8 +1193,8 @@ Partial Class NewChassis
         '
         'FrOuterCamberBindingSource
         '
-        Me.FrOuterCamberBindingSource.DataMember = "FrSuspension_FrOuterCamber"
         Me.FrOuterCamberBindingSource.DataSource = Me.FrSuspensionBindingSource
+        Me.FrOuterCamberBindingSource.DataMember = "FrSuspension_FrOuterCamber"
         '
         'FrOuterCamberTableAdapter
         '
@@ -1202,8 +1202,8 @@ Partial Class NewChassis
         '
         'RrInnerCamberBindingSource
         '
-        Me.RrInnerCamberBindingSource.DataMember = "RrSuspension_RrInnerCamber"
         Me.RrInnerCamberBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrInnerCamberBindingSource.DataMember = "RrSuspension_RrInnerCamber"
         '
         'RrInnerCamberTableAdapter
         '
@@ -1211,8 +1211,8 @@ Partial Class NewChassis
         '
         'RrOuterCamberBindingSource
         '
-        Me.RrOuterCamberBindingSource.DataMember = "RrSuspension_RrOuterCamber"
         Me.RrOuterCamberBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrOuterCamberBindingSource.DataMember = "RrSuspension_RrOuterCamber"
         '
         'RrOuterCamberTableAdapter
         '

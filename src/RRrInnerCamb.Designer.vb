@@ -59,7 +59,6 @@ Partial Class RRrInnerCamb
         Me.RrInnerCamberDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.RrInnerCamberDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RrInnerCamberDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HorOffsetDataGridViewTextBoxColumn, Me.VertOffsetDataGridViewTextBoxColumn})
-        Me.RrInnerCamberDataGridView.DataSource = Me.RrInnerCamberBindingSource
         Me.RrInnerCamberDataGridView.Location = New System.Drawing.Point(12, 44)
         Me.RrInnerCamberDataGridView.MultiSelect = False
         Me.RrInnerCamberDataGridView.Name = "RrInnerCamberDataGridView"
@@ -148,8 +147,8 @@ Partial Class RRrInnerCamb
         '
         'RrInnerCamberBindingSource
         '
-        Me.RrInnerCamberBindingSource.DataMember = "RrSuspension_RrInnerCamber"
         Me.RrInnerCamberBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrInnerCamberBindingSource.DataMember = "RrSuspension_RrInnerCamber"
         '
         'RrInnerCamberTableAdapter
         '

@@ -40,6 +40,9 @@ Public Class RRrInnerCamb
             i = i + 1
             Rowi = RCCarDataSet.RrSuspension.Item(i)
         Loop
+        ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
+        ' given its binding source here, after Fill, and not in InitializeComponent.
+        Me.RrInnerCamberDataGridView.DataSource = Me.RrInnerCamberBindingSource
 
     End Sub
 

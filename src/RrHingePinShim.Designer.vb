@@ -96,7 +96,6 @@ Partial Class RrHingePinShim
         Me.RrHingePinShimDataGridView.BackgroundColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.RrHingePinShimDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RrHingePinShimDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ShimThkDataGridViewTextBoxColumn})
-        Me.RrHingePinShimDataGridView.DataSource = Me.RrHingePinShimBindingSource
         Me.RrHingePinShimDataGridView.Location = New System.Drawing.Point(15, 44)
         Me.RrHingePinShimDataGridView.Name = "RrHingePinShimDataGridView"
         Me.RrHingePinShimDataGridView.Size = New System.Drawing.Size(152, 150)
@@ -146,8 +145,8 @@ Partial Class RrHingePinShim
         '
         'RrHingePinShimBindingSource
         '
-        Me.RrHingePinShimBindingSource.DataMember = "RrSuspension_RrHingePinShim"
         Me.RrHingePinShimBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrHingePinShimBindingSource.DataMember = "RrSuspension_RrHingePinShim"
         '
         'ShimThkDataGridViewTextBoxColumn
         '

@@ -29,6 +29,9 @@ Public Class RrHingePinShim
             i += 1
             CurRow = RcCarDataSet.RrSuspension(i)
         End While
+        ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
+        ' given its binding source here, after Fill, and not in InitializeComponent.
+        Me.RrHingePinShimDataGridView.DataSource = Me.RrHingePinShimBindingSource
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click

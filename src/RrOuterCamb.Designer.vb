@@ -112,7 +112,6 @@ Partial Class RrOuterCamb
         Me.RrOuterCamberDataGridView.BackgroundColor = System.Drawing.SystemColors.ButtonHighlight
         Me.RrOuterCamberDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RrOuterCamberDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.HorOffsetDataGridViewTextBoxColumn, Me.VertOffsetDataGridViewTextBoxColumn})
-        Me.RrOuterCamberDataGridView.DataSource = Me.RrOuterCamberBindingSource
         Me.RrOuterCamberDataGridView.Location = New System.Drawing.Point(12, 44)
         Me.RrOuterCamberDataGridView.Name = "RrOuterCamberDataGridView"
         Me.RrOuterCamberDataGridView.Size = New System.Drawing.Size(227, 150)
@@ -143,8 +142,8 @@ Partial Class RrOuterCamb
         '
         'RrOuterCamberBindingSource
         '
-        Me.RrOuterCamberBindingSource.DataMember = "RrSuspension_RrOuterCamber"
         Me.RrOuterCamberBindingSource.DataSource = Me.RrSuspensionBindingSource
+        Me.RrOuterCamberBindingSource.DataMember = "RrSuspension_RrOuterCamber"
         '
         'RrOuterCamberTableAdapter
         '

@@ -35,6 +35,9 @@ Public Class RrOuterCamb
             RrPos += 1
             iRoW = Me.RCCarDataSet.RrSuspension.Item(RrPos)
         Loop
+        ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
+        ' given its binding source here, after Fill, and not in InitializeComponent.
+        Me.RrOuterCamberDataGridView.DataSource = Me.RrOuterCamberBindingSource
 
     End Sub
 
