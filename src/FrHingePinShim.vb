@@ -79,7 +79,8 @@ Public Class FrHingePinShim
             MessageBoxDefaultButton.Button2, _
             MessageBoxOptions.DefaultDesktopOnly, False)
         If result = DialogResult.Yes Then
-            FrHingePinShimDataGridView.Rows.RemoveAt(FrHingePinShimDataGridView.SelectedRows(0).Index)
+            ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
+            FrSuspensionFrHingePinShimBindingSource.RemoveAt(FrHingePinShimDataGridView.SelectedRows(0).Index)
         End If
         PictureBox2.Invalidate()
     End Sub

@@ -89,7 +89,8 @@ Public Class FrInnerCamb
             Try
                 ' The current row was marked selected above, so SelectedRows(0) is that row.
                 ' Removal changes only the dataset; the database follows on Save and Exit.
-                FrInnerCamberDataGridView.Rows.RemoveAt(FrInnerCamberDataGridView.SelectedRows(0).Index)
+                ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
+                FrInnerCamberBindingSource.RemoveAt(FrInnerCamberDataGridView.SelectedRows(0).Index)
             Catch ex As Exception
                 MessageBox.Show("Problem when deleting row: " & ex.Message)
             End Try

@@ -71,7 +71,8 @@ Public Class FrOuterCamb
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to delete the selected row?", "Delete Outer Camber Row?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
         If result = vbYes Then
             Try
-                FrOuterCamberDataGridView.Rows.RemoveAt(FrOuterCamberDataGridView.SelectedRows(0).Index)
+                ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
+                FrOuterCamberBindingSource.RemoveAt(FrOuterCamberDataGridView.SelectedRows(0).Index)
             Catch ex As Exception
                 MessageBox.Show("Problem when deleting folder: " + ex.Message)
             End Try

@@ -100,7 +100,8 @@ Public Class RRrInnerCamb
             ' here.
             Try
                 ' Delete the row from the grid
-                Me.RrInnerCamberDataGridView.Rows.RemoveAt(Me.RrInnerCamberDataGridView.SelectedRows(0).Index)
+                ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
+                Me.RrInnerCamberBindingSource.RemoveAt(Me.RrInnerCamberDataGridView.SelectedRows(0).Index)
             Catch ex As Exception
                 MessageBox.Show("Problem when deleting row: " & ex.Message)
             End Try

@@ -77,7 +77,8 @@ Public Class RrHingePinShim
                        False)
         If iResponse = DialogResult.Yes Then
             ' Removed only from the dataset; the database changes on Save and Exit.
-            RrHingePinShimDataGridView.Rows.RemoveAt(RrHingePinShimDataGridView.SelectedRows(0).Index)
+            ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
+            RrHingePinShimBindingSource.RemoveAt(RrHingePinShimDataGridView.SelectedRows(0).Index)
         End If
         PictureBox2.Invalidate()
     End Sub

@@ -84,7 +84,8 @@ Public Class RrOuterCamb
             Try
                 ' This removes the bound row from the DataSet only; it is written to the database
                 ' on Save and Exit.
-                Me.RrOuterCamberDataGridView.Rows.RemoveAt(Me.RrOuterCamberDataGridView.SelectedRows(0).Index)
+                ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
+                Me.RrOuterCamberBindingSource.RemoveAt(Me.RrOuterCamberDataGridView.SelectedRows(0).Index)
             Catch ex As Exception
                 MessageBox.Show("Problem when deleting folder: " & ex.Message)
             End Try

@@ -1,0 +1,277 @@
+Imports System.IO
+Imports RCRollCentreV162
+
+''' <summary>
+''' One test for each job of the program (shared/JOBS.md), each driving Main and its forms as a
+''' user's click or key does.
+''' </summary>
+Public Class JobTests
+
+    <Fact>
+    Public Sub Job01_StartOpensSetupWithBothEndsComputed()
+        Dim main = OpenMain()
+        Assert.Same(main.TabRollCentre, main.tctrlMain.SelectedTab)
+        Assert.Equal("Sample Touring Car", main.cboxChassisNameSht2.Text)
+        Assert.Equal(3.93, Number(main.FrRollCentre.Text), 2)
+        Assert.Equal(5.99, Number(main.RrRollCentre.Text), 2)
+        Assert.NotEqual(0, Number(main.lblFrCGain.Text))
+        Assert.NotEqual(0, Number(main.lblRrCGain.Text))
+    End Sub
+
+    <Fact>
+    Public Sub Job02_ChoosingAModelRecomputesBothEnds()
+        Dim main = OpenMain(secondModel:=True)
+        main.cboxChassisNameSht2.SelectedIndex = 1
+        Application.DoEvents()
+        Assert.Equal("7", main.tboxFrRHght.Text)
+        Assert.Equal(5.23, Number(main.FrRollCentre.Text), 2)
+        Assert.Equal(7.64, Number(main.RrRollCentre.Text), 2)
+    End Sub
+
+    <Fact>
+    Public Sub Job03_LeavingAModelSheetBoxStoresItAndRecomputes()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        Assert.Equal("20", main.tboxX1.Text)
+        Leave(main.tboxX1, "22")
+        Assert.Equal(22, main.RCCarDataSet.FrSuspension(0).X1)
+        Assert.NotEqual(3.93, Math.Round(Number(main.FrRollCentre.Text), 2))
+    End Sub
+
+    <Fact>
+    Public Sub Job04_ModelViewSwitchesEndsAndDrawings()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        main.rbtnRear.PerformClick()
+        Assert.Equal("6", main.tboxRideHght.Text)
+        main.btnVariable.PerformClick()
+        ' Refresh paints once; the variables view sets its image on every paint, which asks for
+        ' another, so a pumped message loop never runs dry here.
+        main.picboxModel.Refresh()
+        Assert.NotNull(main.picboxModel.Image)
+        main.btnModel.PerformClick()
+        Assert.Null(main.picboxModel.Image)
+        main.rbtnFront.PerformClick()
+        Assert.Equal("5", main.tboxRideHght.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job05_SavedModelIsThereAfterARestart()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        Leave(main.tboxRideHght, "6")
+        Assert.Equal({"Data Base Updated"}, Answering(Sub() main.btnSave.PerformClick(), DialogResult.OK))
+        Leave(main.tboxChassThk, "3")
+        Assert.Equal({"Data Base Updated"}, Answering(Sub() main.SaveToolStripButton.PerformClick(), DialogResult.OK))
+        main = OpenMain(fresh:=False)
+        Assert.Equal("6", main.tboxFrRHght.Text)
+        Assert.Equal(3, main.RCCarDataSet.Chassis(0).ChassisThk)
+    End Sub
+
+    <Fact>
+    Public Sub Job06_DeleteAsksThenRemovesTheModelAndItsRows()
+        Dim main = OpenMain(secondModel:=True)
+        Answering(Sub() main.btnDeleteModel.PerformClick(), DialogResult.No)
+        Assert.Equal(2, Count("Chassis"))
+        Dim seen = Answering(Sub() main.DeleteToolStripButton.PerformClick(), DialogResult.Yes)
+        Assert.Contains("Sample Touring Car", Assert.Single(seen))
+        Assert.Equal(1, Count("Chassis"))
+        For Each table In {"FrSuspension", "RrSuspension"}
+            Assert.Equal(1, Count(table))
+        Next
+        For Each table In {"FrHingePinShim", "RrHingePinShim", "FrInnerCamber", "FrOuterCamber", "RrInnerCamber", "RrOuterCamber"}
+            Assert.Equal(0, Count(table))
+        Next
+        Assert.Equal("Second Car", main.cboxChassisName.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job07_NewModelIsRefusedEmptyThenAddedAndShown()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        main.btnNew.PerformClick()
+        Dim form = Forms.NewChassis
+        Assert.True(form.Visible)
+        Assert.Equal({"Enter a unique name for the new Chassis"}, Answering(Sub() form.btnAdd.PerformClick(), DialogResult.OK))
+        FillNewChassis(form, "Buggy")
+        form.btnAdd.PerformClick()
+        Application.DoEvents()
+        Assert.False(form.Visible)
+        Assert.Equal(2, Count("Chassis"))
+        Assert.Equal(2, Count("FrSuspension"))
+        Assert.Equal(2, Count("RrSuspension"))
+        Assert.Equal("Buggy", main.cboxChassisName.Text)
+        Assert.Equal(3.93, Number(main.FrRollCentre.Text), 2)
+        main.NewToolStripButton.PerformClick()
+        Assert.True(Forms.NewChassis.Visible)
+        Forms.NewChassis.btnCancel.PerformClick()
+        Assert.False(Forms.NewChassis.Visible)
+    End Sub
+
+    ''' <summary>
+    ''' Types the sample model's values into every box of NewChassis.
+    ''' </summary>
+    Friend Shared Sub FillNewChassis(form As NewChassis, name As String)
+        form.tboxChassisName.Text = name
+        form.tboxCarWidth.Text = "190" : form.tboxChassWidth.Text = "90" : form.tboxChassThk.Text = "2.5"
+        For Each box In {form.tboxFrTWidth, form.tboxRrTWidth} : box.Text = "26" : Next
+        For Each box In {form.tboxFrTDia, form.tboxRrTDia} : box.Text = "64" : Next
+        form.tboxFrCamb.Text = "0" : form.tboxRrCamb.Text = "-1"
+        form.tboxFrRideHght.Text = "5" : form.tboxRrRideHght.Text = "6"
+        form.tboxFrY1.Text = "10" : form.tboxRrY1.Text = "11"
+        form.tboxFrY2.Text = "34" : form.tboxRrY2.Text = "35"
+        For Each box In {form.tboxFrX1, form.tboxRrX1, form.tboxFrLAxle, form.tboxRrLAxle} : box.Text = "20" : Next
+        For Each box In {form.tboxFrX2, form.tboxRrX2, form.tboxFrLKing, form.tboxRrLKing} : box.Text = "30" : Next
+        For Each box In {form.tboxFrLarm, form.tboxRrLarm} : box.Text = "50" : Next
+        For Each box In {form.tboxFrLCamblnk, form.tboxRrLCamblnk} : box.Text = "38" : Next
+    End Sub
+
+    <Fact>
+    Public Sub Job08_HingePinShimsAreListedDrawnDeletedAndSaved()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        main.btnHPShim.PerformClick()
+        Dim form = Forms.FrHingePinShim
+        Dim grid = form.FrHingePinShimDataGridView
+        Assert.Equal({1.0F, 2.0F}, Cells(grid, 0))
+        form.BtnDraw.PerformClick()
+        Application.DoEvents()
+        grid.CurrentCell = grid(0, 0)
+        Answering(Sub() form.btnDelete.PerformClick(), DialogResult.Yes)
+        Assert.Equal({2.0F}, Cells(grid, 0))
+        form.btnAdd.PerformClick()
+        Assert.Equal(1, Count("FrHingePinShim"))
+        Assert.Equal(1, main.RCCarDataSet.FrHingePinShim.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Job09_InnerCamberPositionsAreListedDrawnDeletedAndSaved()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        main.btnInner.PerformClick()
+        Dim form = Forms.FrInnerCamb
+        Dim grid = form.FrInnerCamberDataGridView
+        Assert.Equal({3.0F, 6.0F}, Cells(grid, 1))
+        form.BtnDraw.PerformClick()
+        Application.DoEvents()
+        grid.CurrentCell = grid(0, 0)
+        Answering(Sub() form.btnDelete.PerformClick(), DialogResult.Yes)
+        Assert.Equal({6.0F}, Cells(grid, 1))
+        form.btnAdd.PerformClick()
+        Assert.Equal(1, Count("FrInnerCamber"))
+        Assert.Equal(1, main.RCCarDataSet.FrInnerCamber.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Job10_OuterCamberPositionsAreListedDrawnDeletedAndSaved()
+        Dim main = OpenMain()
+        main.tctrlMain.SelectedTab = main.TabModel
+        main.btnOuter.PerformClick()
+        Dim form = Forms.FrOuterCamb
+        Dim grid = form.FrOuterCamberDataGridView
+        Assert.Equal({0.0F, -2.0F}, Cells(grid, 0))
+        form.BtnDraw.PerformClick()
+        Application.DoEvents()
+        grid.CurrentCell = grid(0, 0)
+        Answering(Sub() form.btnDelete.PerformClick(), DialogResult.Yes)
+        Assert.Equal({-2.0F}, Cells(grid, 0))
+        form.btnAdd.PerformClick()
+        Assert.Equal(1, Count("FrOuterCamber"))
+        Assert.Equal(1, main.RCCarDataSet.FrOuterCamber.Count)
+    End Sub
+
+    ''' <summary>
+    ''' The values of one column of an editor's grid, its empty new row left out.
+    ''' </summary>
+    Friend Shared Function Cells(grid As DataGridView, column As Integer) As Single()
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CSng(r.Cells(column).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Job11_SetupChangesMoveEachEndsRollCentre()
+        Dim main = OpenMain()
+        For Each change In {(main.tboxFrRHght, "6", main.FrRollCentre), (main.tboxFrCamber, "1", main.FrRollCentre),
+                            (main.tboxFrTDia, "62", main.FrRollCentre), (main.tboxFrTWidth, "28", main.FrRollCentre),
+                            (main.tboxRrRHght, "7", main.RrRollCentre), (main.tboxRrCamber, "0", main.RrRollCentre),
+                            (main.tboxRrTDia, "62", main.RrRollCentre), (main.tboxRrTWidth, "28", main.RrRollCentre)}
+            Dim before = change.Item3.Text
+            Leave(change.Item1, change.Item2)
+            Assert.NotEqual(before, change.Item3.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Job12_ArmMovementChangesCamberGain()
+        Dim main = OpenMain()
+        Dim front = Number(main.lblFrCGain.Text)
+        Dim rear = Number(main.lblRrCGain.Text)
+        Leave(main.tboxFrArmAngle, "10")
+        Leave(main.tboxRrArmAngle, "10")
+        Assert.True(Number(main.lblFrCGain.Text) > front)
+        Assert.True(Number(main.lblRrCGain.Text) > rear)
+    End Sub
+
+    <Fact>
+    Public Sub Job13_ClickingAMountingPointSelectsIt()
+        Dim main = OpenMain()
+        Dim before = main.FrRollCentre.Text
+        ' The second inner camber link position, (30, 37), where the front view draws it.
+        Dim scale = CSng(Field(main, "FrScFact"))
+        Dim pixel As New Point(CInt(Field(main, "FrX0") + 30 * scale), CInt(Field(main, "FrY0") - 37 * scale))
+        Cursor.Position = main.picboxFront.PointToScreen(pixel)
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(main.picboxFront, {New MouseEventArgs(MouseButtons.Left, 1, pixel.X, pixel.Y, 0)})
+        Assert.Equal(1, Field(main, "FrICPos"))
+        Assert.NotEqual(before, main.FrRollCentre.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Job14_AnimationRollsAndComesBackToTheStaticView()
+        Dim main = OpenMain()
+        Dim front = main.FrRollCentre.Text
+        Dim rearKingPin = CDbl(Field(main, "RrX4"))
+        Assert.Empty(Answering(Sub() main.btnFrAnimate.PerformClick()))
+        main.rbtnRrUp.Checked = True
+        Assert.Empty(Answering(Sub() main.btnRrAnimate.PerformClick()))
+        Assert.False(CBool(Field(main, "booAnimate")))
+        Assert.Equal(front, main.FrRollCentre.Text)
+        Assert.Equal(rearKingPin, CDbl(Field(main, "RrX4")), 3)
+    End Sub
+
+    <Fact>
+    Public Sub Job15_SetupFilesAreWrittenReadAndNotesKept()
+        Dim main = OpenMain()
+        main.btnSetupNotes.PerformClick()
+        Forms.SetupNotes.tboxSetupNotes.Text = "soft springs"
+        Forms.SetupNotes.btnOK.PerformClick()
+        main.btnSetupNotes.PerformClick()
+        Forms.SetupNotes.tboxSetupNotes.Text = "dropped"
+        Forms.SetupNotes.btnCancel.PerformClick()
+        Assert.Equal("soft springs", main.SNotes)
+
+        Dim file = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".txt")
+        Answering(Sub() main.btnSaveSetup.PerformClick(), file)
+        Assert.Equal({"Sample Touring Car,1", "5,0,64,26", "0,0,1", "6,-1,64,26", "0,0,1", "soft springs"}, IO.File.ReadAllLines(file))
+        Leave(main.tboxFrRHght, "8")
+        main.SNotes = ""
+        Answering(Sub() main.btnLoadSetup.PerformClick(), file)
+        Assert.Equal("5", main.tboxFrRHght.Text)
+        Assert.Equal(3.93, Number(main.FrRollCentre.Text), 2)
+        Assert.StartsWith("soft springs", main.SNotes)
+
+        IO.File.WriteAllText(file, "not a setup")
+        Dim seen = Answering(Sub() main.btnLoadSetup.PerformClick(), file, DialogResult.OK)
+        Assert.StartsWith("Cannot read file from disk", seen(1))
+    End Sub
+
+    <Fact>
+    Public Sub Job16_PrintInformsAndHelpOpensAbout()
+        Dim main = OpenMain()
+        Dim seen = Answering(Sub() main.PrintToolStripButton.PerformClick(), DialogResult.OK)
+        Assert.StartsWith("Haven't figured this out Yet.", Assert.Single(seen))
+        main.HelpToolStripButton.PerformClick()
+        Application.DoEvents()
+        Assert.True(Forms.About.Visible)
+        Assert.Contains(Global.RCRollCentreV162.My.MyProject.Application.Info.Title, Forms.About.Text)
+    End Sub
+End Class
