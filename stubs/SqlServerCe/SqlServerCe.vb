@@ -29,7 +29,7 @@ Namespace System.Data.SqlServerCe
         Public Overrides Sub Open()
             Dim folder = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
             If String.IsNullOrEmpty(folder) Then folder = AppDomain.CurrentDomain.BaseDirectory
-            Db.ConnectionString = _connectionString.Replace("|DataDirectory|", folder & "\").Replace("\"c, Global.System.IO.Path.DirectorySeparatorChar)
+            Db.ConnectionString = _connectionString.Replace("|DataDirectory|", folder).Replace("\"c, Global.System.IO.Path.DirectorySeparatorChar)
             Db.Open()
         End Sub
 
