@@ -89,7 +89,7 @@ Public Class RuleTests
                      {main.tboxFrRHght.Text, main.tboxFrCamber.Text, main.tboxFrTDia.Text, main.tboxFrTWidth.Text,
                       main.tboxRrRHght.Text, main.tboxRrCamber.Text, main.tboxRrTDia.Text, main.tboxRrTWidth.Text})
         Assert.Equal({1, 2, 0, 2, 1, 2}, {"FrHPPos", "FrICPos", "FrOCPos", "RrHPPos", "RrICPos", "RrOCPos"}.Select(Function(name) CInt(Field(main, name))))
-        Assert.Equal("first note" & vbCrLf & "second note", main.SNotes.Trim().Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf))
+        Assert.Equal({"first note", "second note"}, main.SNotes.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries))
     End Sub
 
     <Fact>
