@@ -126,58 +126,28 @@ Public Class JobTests
         For Each box In {form.tboxFrLCamblnk, form.tboxRrLCamblnk} : box.Text = "38" : Next
     End Sub
 
-    <Fact>
-    Public Sub Job08_HingePinShimsAreListedDrawnDeletedAndSaved()
+    ''' <summary>
+    ''' Jobs 8, 9 and 10: the hinge pin shim, inner and outer camber link editors of the front end.
+    ''' </summary>
+    <Theory>
+    <InlineData("btnHPShim", "FrHingePinShim", "FrHingePinShim", 0, 1.0F, 2.0F)>
+    <InlineData("btnInner", "FrInnerCamb", "FrInnerCamber", 1, 3.0F, 6.0F)>
+    <InlineData("btnOuter", "FrOuterCamb", "FrOuterCamber", 0, 0.0F, -2.0F)>
+    Public Sub Jobs08To10_EditorListsDrawsDeletesAndSavesItsRows(button As String, editor As String, table As String, column As Integer, first As Single, second As Single)
         Dim main = OpenMain()
         main.tctrlMain.SelectedTab = main.TabModel
-        main.btnHPShim.PerformClick()
-        Dim form = Forms.FrHingePinShim
-        Dim grid = form.FrHingePinShimDataGridView
-        Assert.Equal({1.0F, 2.0F}, Cells(grid, 0))
-        form.BtnDraw.PerformClick()
+        CType(main.Controls.Find(button, True).Single(), Button).PerformClick()
+        Dim form = CType(CallByName(Forms, editor, CallType.Get), Form)
+        Dim grid = form.Controls.OfType(Of DataGridView).Single()
+        Assert.Equal({first, second}, Cells(grid, column))
+        CType(form.Controls.Find("BtnDraw", True).Single(), Button).PerformClick()
         Application.DoEvents()
         grid.CurrentCell = grid(0, 0)
-        Answering(Sub() form.btnDelete.PerformClick(), DialogResult.Yes)
-        Assert.Equal({2.0F}, Cells(grid, 0))
-        form.btnAdd.PerformClick()
-        Assert.Equal(1, Count("FrHingePinShim"))
-        Assert.Equal(1, main.RCCarDataSet.FrHingePinShim.Count)
-    End Sub
-
-    <Fact>
-    Public Sub Job09_InnerCamberPositionsAreListedDrawnDeletedAndSaved()
-        Dim main = OpenMain()
-        main.tctrlMain.SelectedTab = main.TabModel
-        main.btnInner.PerformClick()
-        Dim form = Forms.FrInnerCamb
-        Dim grid = form.FrInnerCamberDataGridView
-        Assert.Equal({3.0F, 6.0F}, Cells(grid, 1))
-        form.BtnDraw.PerformClick()
-        Application.DoEvents()
-        grid.CurrentCell = grid(0, 0)
-        Answering(Sub() form.btnDelete.PerformClick(), DialogResult.Yes)
-        Assert.Equal({6.0F}, Cells(grid, 1))
-        form.btnAdd.PerformClick()
-        Assert.Equal(1, Count("FrInnerCamber"))
-        Assert.Equal(1, main.RCCarDataSet.FrInnerCamber.Count)
-    End Sub
-
-    <Fact>
-    Public Sub Job10_OuterCamberPositionsAreListedDrawnDeletedAndSaved()
-        Dim main = OpenMain()
-        main.tctrlMain.SelectedTab = main.TabModel
-        main.btnOuter.PerformClick()
-        Dim form = Forms.FrOuterCamb
-        Dim grid = form.FrOuterCamberDataGridView
-        Assert.Equal({0.0F, -2.0F}, Cells(grid, 0))
-        form.BtnDraw.PerformClick()
-        Application.DoEvents()
-        grid.CurrentCell = grid(0, 0)
-        Answering(Sub() form.btnDelete.PerformClick(), DialogResult.Yes)
-        Assert.Equal({-2.0F}, Cells(grid, 0))
-        form.btnAdd.PerformClick()
-        Assert.Equal(1, Count("FrOuterCamber"))
-        Assert.Equal(1, main.RCCarDataSet.FrOuterCamber.Count)
+        Answering(Sub() CType(form.Controls.Find("btnDelete", True).Single(), Button).PerformClick(), DialogResult.Yes)
+        Assert.Equal({second}, Cells(grid, column))
+        CType(form.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
+        Assert.Equal(1, Count(table))
+        Assert.Equal(1, main.RCCarDataSet.Tables(table).Rows.Count)
     End Sub
 
     ''' <summary>
