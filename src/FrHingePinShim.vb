@@ -51,7 +51,7 @@ Public Class FrHingePinShim
         Else
             If Me.Validate Then
                 Me.Validate()
-                Me.FrHingePinShimBindingSource.EndEdit()
+                Me.FrSuspensionFrHingePinShimBindingSource.EndEdit()
                 rc = Me.FrHingePinShimTableAdapter.Update(Me.RCCarDataSet)
 
                 ' Refills Main's copy of the shim table so that it shows the saved rows.
@@ -61,6 +61,7 @@ Public Class FrHingePinShim
                 System.Windows.Forms.MessageBox.Show(Me, "Validation errors occurred.", _
                   "Save", System.Windows.Forms.MessageBoxButtons.OK, _
                   System.Windows.Forms.MessageBoxIcon.Warning)
+                Exit Sub
             End If
             Me.Close()
         End If
@@ -78,7 +79,8 @@ Public Class FrHingePinShim
             MessageBoxIcon.Question, _
             MessageBoxDefaultButton.Button2, _
             MessageBoxOptions.DefaultDesktopOnly, False)
-        If result = DialogResult.Yes Then
+        ' The grid's empty new row holds no shim, so there is nothing to remove there.
+        If result = DialogResult.Yes And Not FrHingePinShimDataGridView.CurrentRow.IsNewRow Then
             ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
             FrSuspensionFrHingePinShimBindingSource.RemoveAt(FrHingePinShimDataGridView.SelectedRows(0).Index)
         End If
@@ -111,6 +113,8 @@ Public Class FrHingePinShim
         'Get the max and min values of Front Type
         If NumRows > 1 Then
             For i = 1 To NumRows - 1
+                ' A row whose thickness is still empty is not plotted.
+                If IsDBNull(DG(0, i - 1).Value) Then Continue For
                 'Get the value of the next shim thickness from the datagrid view
                 ZF = CSng(DG(0, i - 1).Value)
                 If ZF < X0 Then
@@ -156,6 +160,7 @@ Public Class FrHingePinShim
             Call CentreMark(mymatrix, myPen1, PictureBox2, e.Graphics, i, j, D)
 
             For l = 1 To NumRows - 1
+                If IsDBNull(DG(0, l - 1).Value) Then Continue For
                 i = CInt(Int(XPictSize - 2 * PlotMargin) / 2)
                 j = (DG(0, l - 1).Value - X0) * ScFact
                 Call Cross(myPen1, PictureBox2, e.Graphics, i, j, D)

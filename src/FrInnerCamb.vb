@@ -64,9 +64,9 @@ Public Class FrInnerCamb
             Else
                 System.Windows.Forms.MessageBox.Show(Me, "Validation errors occurred.",
                                                      "Save", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                ' The form stays open so that the rows can be corrected.
+                Exit Sub
             End If
-            ' Close runs after the warning as well; on that path nothing is written to the
-            ' database.
             Me.Close()
         End If
 
@@ -84,7 +84,8 @@ Public Class FrInnerCamb
                                         ("Are you sure you want to delete the selected row?", "Delete Inner Camber Row?", _
                                         MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
                                          MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
-        If result = DialogResult.Yes Then
+        ' The grid's empty new row holds no position, so there is nothing to remove there.
+        If result = DialogResult.Yes And Not FrInnerCamberDataGridView.CurrentRow.IsNewRow Then
             ' continue with deletion 
             Try
                 ' The current row was marked selected above, so SelectedRows(0) is that row.
@@ -126,6 +127,8 @@ Public Class FrInnerCamb
             ' The last grid row is the empty new-row placeholder, so only rows 0 to nRows-2 are
             ' read; nRows of 1 or less means there is no data.
             For iRow = 1 To nRows - 1
+                ' A row with an empty offset is not plotted.
+                If IsDBNull(myDGV(0, iRow - 1).Value) OrElse IsDBNull(myDGV(1, iRow - 1).Value) Then Continue For
                 X1S = myDGV(0, iRow - 1).Value
                 If X1S < XMin Then XMin = X1S
                 If X1S > XMax Then XMax = X1S
@@ -167,6 +170,7 @@ Public Class FrInnerCamb
         ' upwards.
         MA = New Drawing2D.Matrix(1, 0, 0, -1, XOrign, YOrign)   'Transform coordinates using XOrign and YOrign and yAxis flip
         gr.Transform = MA
+        MA.Dispose()
 
         'Plot the data
         myPen1.Width = 1
@@ -182,6 +186,7 @@ Public Class FrInnerCamb
             Y1 = CInt(-YMIn * ScFact)                                          'Set origin to be minimum coordinates
             CentreMark(myPen1, PictureBox2, e.Graphics, X1, Y1, D)  'plot the hub centre
             For iRow = 1 To nRows - 1
+                If IsDBNull(myDGV(0, iRow - 1).Value) OrElse IsDBNull(myDGV(1, iRow - 1).Value) Then Continue For
                 X1 = (myDGV(0, iRow - 1).Value - XMin) * ScFact    'rescale the coordinates using the scale factor
                 Y1 = (myDGV(1, iRow - 1).Value - YMIn) * ScFact    'rescale the coordinates using the scale factor
                 Cross(myPen1, PictureBox2, e.Graphics, X1, Y1, D)

@@ -55,6 +55,7 @@ Public Class FrOuterCamb
             ' to commit it to the database.
             MessageBox.Show(Me, "Validation errors occurred.", "Save", _
                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End If
         Me.Close()
     End Sub
@@ -69,7 +70,8 @@ Public Class FrOuterCamb
         FrOuterCamberDataGridView.CurrentRow.Selected = True
 
         Dim result As DialogResult = MessageBox.Show("Are you sure you want to delete the selected row?", "Delete Outer Camber Row?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.DefaultDesktopOnly, False)
-        If result = vbYes Then
+        ' The grid's empty new row holds no position, so there is nothing to remove there.
+        If result = vbYes And Not FrOuterCamberDataGridView.CurrentRow.IsNewRow Then
             Try
                 ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
                 FrOuterCamberBindingSource.RemoveAt(FrOuterCamberDataGridView.SelectedRows(0).Index)
@@ -106,6 +108,8 @@ Public Class FrOuterCamb
         If RowCount > 1 Then   'find minimum and maximum values of X and Y coords
             ' The grid's RowCount includes its empty new-entry row, hence RowCount - 1.
             For Rowi = 1 To RowCount - 1     'look at all rows of sapreadsheet except last one, which should be empty
+                ' A row with an empty offset is not plotted.
+                If IsDBNull(FrOuterCamberDataGridView.Item(0, Rowi - 1).Value) OrElse IsDBNull(FrOuterCamberDataGridView.Item(1, Rowi - 1).Value) Then Continue For
                 X = FrOuterCamberDataGridView.Item(0, Rowi - 1).Value
                 If X < MinX Then
                     MinX = X
@@ -179,6 +183,7 @@ Public Class FrOuterCamb
             TestValueY = (0 - MinY) * ScFact
             CentreMark(myPen1, PictureBox2, e.Graphics, TestValueX, TestValueY, Dr)
             For Rowi = 1 To RowCount - 1    'loop for all rows except last which should be empty
+                If IsDBNull(FrOuterCamberDataGridView.Item(0, Rowi - 1).Value) OrElse IsDBNull(FrOuterCamberDataGridView.Item(1, Rowi - 1).Value) Then Continue For
                 TestValueX = (FrOuterCamberDataGridView.Item(0, Rowi - 1).Value - MinX) * ScFact
                 TestValueY = (FrOuterCamberDataGridView.Item(1, Rowi - 1).Value - MinY) * ScFact
                 Cross(myPen1, PictureBox2, e.Graphics, TestValueX, TestValueY, Dr)

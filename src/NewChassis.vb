@@ -103,9 +103,11 @@ Public Class NewChassis
         cboxCopyChassis.Visible = True
         cboxCopyChassis.Enabled = True
         ' Moving to the end and back changes Current when there are two or more models. That makes
-        ' CurrentChanged run and fill the boxes from the first model.
+        ' CurrentChanged run and fill the boxes from the first model. With a single model Current
+        ' does not change, so the handler is called directly.
         ChassisBindingSource.MoveLast()
         ChassisBindingSource.MoveFirst()
+        If ChassisBindingSource.Count = 1 Then ChassisBindingSource_CurrentChanged(sender, e)
         ckboxHPShim.Visible = True
         ckboxICambLnk.Visible = True
         ckboxOCambLnk.Visible = True
@@ -124,115 +126,115 @@ Public Class NewChassis
             MsgBox("Enter a unique name for the new Chassis")
             Exit Sub
         End If
-        If tboxCarWidth.Text = "" Then
+        If Not IsNumeric(tboxCarWidth.Text) Then
             MsgBox("Enter a value for CarWidth")
             Exit Sub
         End If
-        If tboxChassWidth.Text = "" Then
+        If Not IsNumeric(tboxChassWidth.Text) Then
             MsgBox("Enter a value for ChassisWidth")
             Exit Sub
         End If
-        If tboxChassThk.Text = "" Then
+        If Not IsNumeric(tboxChassThk.Text) Then
             MsgBox("Enter a value for ChassisThk")
             Exit Sub
         End If
 
 
-        If tboxFrTWidth.Text = "" Then
+        If Not IsNumeric(tboxFrTWidth.Text) Then
             MsgBox("Enter a value for Front Tire Width")
             Exit Sub
         End If
-        If tboxFrTDia.Text = "" Then
+        If Not IsNumeric(tboxFrTDia.Text) Then
             MsgBox("Enter a value for Front Tire Dia")
             Exit Sub
         End If
 
-        If tboxFrCamb.Text = "" Then
+        If Not IsNumeric(tboxFrCamb.Text) Then
             MsgBox("Enter a value for Front Camber")
             Exit Sub
         End If
-        If tboxFrRideHght.Text = "" Then
+        If Not IsNumeric(tboxFrRideHght.Text) Then
             MsgBox("Enter a value for Front Ride Height")
             Exit Sub
         End If
-        If tboxFrX1.Text = "" Then
+        If Not IsNumeric(tboxFrX1.Text) Then
             MsgBox("Enter a value for Front X1 position")
             Exit Sub
         End If
-        If tboxFrY1.Text = "" Then
+        If Not IsNumeric(tboxFrY1.Text) Then
             MsgBox("Enter a value for Front Y1 position")
             Exit Sub
         End If
-        If tboxFrLarm.Text = "" Then
+        If Not IsNumeric(tboxFrLarm.Text) Then
             MsgBox("Enter a value for Front Arm Length")
             Exit Sub
         End If
-        If tboxFrX2.Text = "" Then
+        If Not IsNumeric(tboxFrX2.Text) Then
             MsgBox("Enter a value for Front X2 position")
             Exit Sub
         End If
-        If tboxFrY2.Text = "" Then
+        If Not IsNumeric(tboxFrY2.Text) Then
             MsgBox("Enter a value for Front Y2 position")
             Exit Sub
         End If
-        If tboxFrLCamblnk.Text = "" Then
+        If Not IsNumeric(tboxFrLCamblnk.Text) Then
             MsgBox("Enter a value for Front Camber Link Length")
             Exit Sub
         End If
-        If tboxFrLKing.Text = "" Then
+        If Not IsNumeric(tboxFrLKing.Text) Then
             MsgBox("Enter a value for Front King Pin Length")
             Exit Sub
         End If
-        If tboxFrLAxle.Text = "" Then
+        If Not IsNumeric(tboxFrLAxle.Text) Then
             MsgBox("Enter a value for Front Axle to Arm Pivot distance")
             Exit Sub
         End If
 
-        If tboxRrTWidth.Text = "" Then
+        If Not IsNumeric(tboxRrTWidth.Text) Then
             MsgBox("Enter a value for Rear Tire Width")
             Exit Sub
         End If
-        If tboxRrTDia.Text = "" Then
+        If Not IsNumeric(tboxRrTDia.Text) Then
             MsgBox("Enter a value for Rear Tire Dia")
             Exit Sub
         End If
-        If tboxRrCamb.Text = "" Then
+        If Not IsNumeric(tboxRrCamb.Text) Then
             MsgBox("Enter a value for Rear Camber")
             Exit Sub
         End If
-        If tboxRrRideHght.Text = "" Then
+        If Not IsNumeric(tboxRrRideHght.Text) Then
             MsgBox("Enter a value for Rear Ride Height")
             Exit Sub
         End If
-        If tboxRrX1.Text = "" Then
+        If Not IsNumeric(tboxRrX1.Text) Then
             MsgBox("Enter a value for Rear X1 position")
             Exit Sub
         End If
-        If tboxRrY1.Text = "" Then
+        If Not IsNumeric(tboxRrY1.Text) Then
             MsgBox("Enter a value for Rear Y1 position")
             Exit Sub
         End If
-        If tboxRrLarm.Text = "" Then
+        If Not IsNumeric(tboxRrLarm.Text) Then
             MsgBox("Enter a value for Rear Arm Length")
             Exit Sub
         End If
-        If tboxRrX2.Text = "" Then
+        If Not IsNumeric(tboxRrX2.Text) Then
             MsgBox("Enter a value for Rear X2 position")
             Exit Sub
         End If
-        If tboxRrY2.Text = "" Then
+        If Not IsNumeric(tboxRrY2.Text) Then
             MsgBox("Enter a value for Rear Y2 position")
             Exit Sub
         End If
-        If tboxRrLCamblnk.Text = "" Then
+        If Not IsNumeric(tboxRrLCamblnk.Text) Then
             MsgBox("Enter a value for Rear Camber Link Length")
             Exit Sub
         End If
-        If tboxRrLKing.Text = "" Then
+        If Not IsNumeric(tboxRrLKing.Text) Then
             MsgBox("Enter a value for Rear King Pin Length")
             Exit Sub
         End If
-        If tboxRrLAxle.Text = "" Then
+        If Not IsNumeric(tboxRrLAxle.Text) Then
             MsgBox("Enter a value for Rear Axle to Arm Pivot distance")
             Exit Sub
         End If

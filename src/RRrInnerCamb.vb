@@ -73,9 +73,10 @@ Public Class RRrInnerCamb
         Else
             ' Alert the user that the validation has failed. No update to the database is made.
             MessageBox.Show(Me, "Validation errors occurred.", "Save", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ' The window stays open so that the rows can be corrected.
+            Exit Sub
         End If
 
-        ' The window closes whether or not validation passed.
         Me.Close()
     End Sub
 
@@ -95,9 +96,8 @@ Public Class RRrInnerCamb
                                                      MessageBoxOptions.DefaultDesktopOnly, False)
 
         ' User clicked Yes
-        If result = Windows.Forms.DialogResult.Yes Then
-            ' Removing the grid's uncommitted new-entry row raises an exception, which is reported
-            ' here.
+        ' The grid's empty new row holds no position, so there is nothing to remove there.
+        If result = Windows.Forms.DialogResult.Yes And Not Me.RrInnerCamberDataGridView.CurrentRow.IsNewRow Then
             Try
                 ' Delete the row from the grid
                 ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
@@ -143,6 +143,8 @@ Public Class RRrInnerCamb
             ' new-entry row is never read. RowNb <= 1 therefore means there are no positions to
             ' plot.
             For i As Integer = 1 To RowNb - 1
+                ' A row with an empty offset is not plotted.
+                If IsDBNull(grid.Item(0, i - 1).Value) OrElse IsDBNull(grid.Item(1, i - 1).Value) Then Continue For
                 hO = CSng(grid.Item(0, i - 1).Value)
                 If hO < hOmin Then hOmin = hO
                 If hO > hOmax Then hOmax = hO
@@ -194,6 +196,7 @@ Public Class RRrInnerCamb
             CentreMark(myPen1, Me.PictureBox2, e.Graphics, X, Y, D)
 
             For i As Integer = 1 To RowNb - 1
+                If IsDBNull(grid.Item(0, i - 1).Value) OrElse IsDBNull(grid.Item(1, i - 1).Value) Then Continue For
                 X = CInt((grid.Item(0, i - 1).Value - hOmin) * ScFact)
                 Y = CInt((grid.Item(1, i - 1).Value - vOmin) * ScFact)
 

@@ -57,8 +57,8 @@ Public Class RrHingePinShim
         Else
             System.Windows.Forms.MessageBox.Show(Me, "Validation errors occurred.", "Save", _
             MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
         End If
-        ' Reached after a failed validation too, so unsaved edits are dropped.
         Me.Close()
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -75,7 +75,8 @@ Public Class RrHingePinShim
                        MessageBoxDefaultButton.Button2, _
                        MessageBoxOptions.DefaultDesktopOnly, _
                        False)
-        If iResponse = DialogResult.Yes Then
+        ' The grid's empty new row holds no shim, so there is nothing to remove there.
+        If iResponse = DialogResult.Yes And Not RrHingePinShimDataGridView.CurrentRow.IsNewRow Then
             ' Removed only from the dataset; the database changes on Save and Exit.
             ' Removed through the grid's binding source, which under Mono is what deletes the bound row.
             RrHingePinShimBindingSource.RemoveAt(RrHingePinShimDataGridView.SelectedRows(0).Index)
@@ -104,8 +105,8 @@ Public Class RrHingePinShim
             Max = 0
             If RowCount > 1 Then
                 For Row = 1 To RowCount - 1
-                    ' Every data row needs a numeric ShimThk; an empty cell fails the conversion
-                    ' to Single.
+                    ' A row whose ShimThk is still empty is not plotted.
+                    If IsDBNull(.Item(0, Row - 1).Value) Then Continue For
                     CurVal = .Item(0, Row - 1).Value
                     If CurVal < Min Then Min = CurVal
                     If CurVal > Max Then Max = CurVal
@@ -125,6 +126,7 @@ Public Class RrHingePinShim
             ' Flips Y so larger shims draw higher, with the origin at the bottom-left margin.
             m = New System.Drawing.Drawing2D.Matrix(1, 0, 0, -1, XPic, YPic)
             g.Transform = m
+            m.Dispose()
             myPen1.Width = 1
             If RowCount <= 1 Then
                 XPict = Int(XPictSize - 2 * B) / 2
@@ -136,6 +138,7 @@ Public Class RrHingePinShim
                 YPict = -Min * ScFact
                 CentreMark(myPen1, PictureBox2, e.Graphics, XPict, YPict, D)
                 For Row = 1 To RowCount - 1
+                    If IsDBNull(.Item(0, Row - 1).Value) Then Continue For
                     XPict = Int(XPictSize - 2 * B) / 2
                     YPict = (.Item(0, Row - 1).Value - Min) * ScFact
                     Cross(myPen1, PictureBox2, e.Graphics, XPict, YPict, D)

@@ -8,6 +8,9 @@ Partial Class RrOuterCamb
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                myPen1.Dispose()
+                myPen2.Dispose()
+                myPen3.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

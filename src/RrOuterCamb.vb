@@ -61,6 +61,7 @@ Public Class RrOuterCamb
             System.Windows.Forms.MessageBox.Show(Me,
                     "Validation errors occurred.", "Save",
                      MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
         End If
         Me.Close()
     End Sub
@@ -80,7 +81,8 @@ Public Class RrOuterCamb
         MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, _
         MessageBoxOptions.DefaultDesktopOnly, False)
 
-        If i = Windows.Forms.DialogResult.Yes Then
+        ' The grid's empty new row holds no position, so there is nothing to remove there.
+        If i = Windows.Forms.DialogResult.Yes And Not Me.RrOuterCamberDataGridView.CurrentRow.IsNewRow Then
             Try
                 ' This removes the bound row from the DataSet only; it is written to the database
                 ' on Save and Exit.
@@ -115,6 +117,8 @@ Public Class RrOuterCamb
             ' RowCount includes the blank new-entry row at the bottom, so only rows 0 to RowN-2
             ' hold data and are scanned.
             For i = 1 To (RowN - 1) 'Find the horixaontal values
+                ' A row with an empty offset is not plotted.
+                If IsDBNull(MyDataGridView.Item(0, i - 1).Value) OrElse IsDBNull(MyDataGridView.Item(1, i - 1).Value) Then Continue For
                 X = MyDataGridView.Item(0, i - 1).Value
                 If X < Xmn Then Xmn = X
                 If X > Xmx Then Xmx = X
@@ -167,6 +171,7 @@ Public Class RrOuterCamb
         Yc = -Ymn * ScFact
         CentreMark(myPen1, PictureBox2, e.Graphics, Xc, Yc, D)
         For i = 1 To RowN - 1 'Plot the Cross points for the vertical data
+            If IsDBNull(MyDataGridView.Item(0, i - 1).Value) OrElse IsDBNull(MyDataGridView.Item(1, i - 1).Value) Then Continue For
             XPos = (MyDataGridView.Item(0, i - 1).Value - Xmn) * ScFact 'Locate the coordinate system to fit pictbox
             YPos = (MyDataGridView.Item(1, i - 1).Value - Ymn) * ScFact
             Cross(myPen1, PictureBox2, e.Graphics, XPos, YPos, D) 'Call the mark routine

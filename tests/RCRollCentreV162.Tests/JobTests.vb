@@ -127,27 +127,56 @@ Public Class JobTests
     End Sub
 
     ''' <summary>
-    ''' Jobs 8, 9 and 10: the hinge pin shim, inner and outer camber link editors of the front end.
+    ''' Jobs 8, 9 and 10: the hinge pin shim, inner and outer camber link editors of each end.
     ''' </summary>
     <Theory>
-    <InlineData("btnHPShim", "FrHingePinShim", "FrHingePinShim", 0, 1.0F, 2.0F)>
-    <InlineData("btnInner", "FrInnerCamb", "FrInnerCamber", 1, 3.0F, 6.0F)>
-    <InlineData("btnOuter", "FrOuterCamb", "FrOuterCamber", 0, 0.0F, -2.0F)>
-    Public Sub Jobs08To10_EditorListsDrawsDeletesAndSavesItsRows(button As String, editor As String, table As String, column As Integer, first As Single, second As Single)
+    <InlineData("btnHPShim", False, "FrHingePinShim", "FrHingePinShim", 0, 1.0F, 2.0F)>
+    <InlineData("btnHPShim", True, "RrHingePinShim", "RrHingePinShim", 0, 1.0F, 2.0F)>
+    <InlineData("btnInner", False, "FrInnerCamb", "FrInnerCamber", 1, 3.0F, 6.0F)>
+    <InlineData("btnInner", True, "RRrInnerCamb", "RrInnerCamber", 0, 0.0F, 3.0F)>
+    <InlineData("btnOuter", False, "FrOuterCamb", "FrOuterCamber", 0, 0.0F, -2.0F)>
+    <InlineData("btnOuter", True, "RrOuterCamb", "RrOuterCamber", 0, 0.0F, -2.0F)>
+    Public Sub Jobs08To10_EditorListsDrawsDeletesAndSavesItsRows(button As String, rear As Boolean, editor As String, table As String, column As Integer, first As Single, second As Single)
         Dim main = OpenMain()
         main.tctrlMain.SelectedTab = main.TabModel
-        CType(main.Controls.Find(button, True).Single(), Button).PerformClick()
-        Dim form = CType(CallByName(Forms, editor, CallType.Get), Form)
-        Dim grid = form.Controls.OfType(Of DataGridView).Single()
+        If rear Then main.rbtnRear.PerformClick()
+        Dim form As Form = Nothing, grid As DataGridView = Nothing
+        Dim open = Sub()
+                       CType(main.Controls.Find(button, True).Single(), Button).PerformClick()
+                       form = CType(CallByName(Forms, editor, CallType.Get), Form)
+                       grid = form.Controls.OfType(Of DataGridView).Single()
+                   End Sub
+        Dim click = Sub(name As String) CType(form.Controls.Find(name, True).Single(), Button).PerformClick()
+        open()
         Assert.Equal({first, second}, Cells(grid, column))
-        CType(form.Controls.Find("BtnDraw", True).Single(), Button).PerformClick()
+        click("BtnDraw")
         Application.DoEvents()
         grid.CurrentCell = grid(0, 0)
-        Answering(Sub() CType(form.Controls.Find("btnDelete", True).Single(), Button).PerformClick(), DialogResult.Yes)
+        Answering(Sub() click("btnDelete"), DialogResult.Yes)
         Assert.Equal({second}, Cells(grid, column))
-        CType(form.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
-        Assert.Equal(1, Count(table))
-        Assert.Equal(1, main.RCCarDataSet.Tables(table).Rows.Count)
+
+        ' A row begun in the grid: drawn while still empty, and saved with the row not yet left.
+        Dim source = CType(grid.DataSource, BindingSource)
+        Dim row = CType(source.AddNew(), DataRowView)
+        Dim plot = form.Controls.Find("PictureBox2", True).Single()
+        plot.DrawToBitmap(New Bitmap(plot.Width, plot.Height), plot.ClientRectangle)
+        For Each name In {"ShimThk", "HorOffset", "VertOffset"}.Where(Function(n) row.Row.Table.Columns.Contains(n))
+            row(name) = 5
+        Next
+        grid.CurrentCell = grid(0, source.IndexOf(row))
+        click("btnAdd")
+        Assert.False(form.Visible)
+        Assert.Equal(2, Count(table))
+        Assert.Equal(2, main.RCCarDataSet.Tables(table).Rows.Count)
+
+        ' Delete on the grid's empty new row removes nothing.
+        open()
+        grid.CurrentCell = grid(0, grid.RowCount - 1)
+        Dim rows = grid.RowCount
+        Assert.Single(Answering(Sub() click("btnDelete"), DialogResult.Yes))
+        Assert.Equal(rows, grid.RowCount)
+        click(If(button = "btnInner", "btnExit", "btnCancel"))
+        Assert.Equal(2, Count(table))
     End Sub
 
     ''' <summary>

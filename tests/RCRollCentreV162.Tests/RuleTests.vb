@@ -93,7 +93,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub NewChassis_RefusesEachEmptyBoxWithItsMessage()
+    Public Sub NewChassis_RefusesEachEmptyOrNonNumericBoxWithItsMessage()
         Dim main = OpenMain()
         main.tctrlMain.SelectedTab = main.TabModel
         main.btnNew.PerformClick()
@@ -110,16 +110,21 @@ Public Class RuleTests
             Next
         Next
         For Each check In checks
-            JobTests.FillNewChassis(form, "Buggy")
-            form.Controls.Find(check.Item1, True).Single().Text = ""
-            Assert.Equal({"Enter " & check.Item2}, Answering(Sub() form.btnAdd.PerformClick(), DialogResult.OK))
+            ' A number box is refused when empty and when it holds no number.
+            For Each entry In If(check.Item1 = "tboxChassisName", {""}, {"", "x"})
+                JobTests.FillNewChassis(form, "Buggy")
+                form.Controls.Find(check.Item1, True).Single().Text = entry
+                Assert.Equal({"Enter " & check.Item2}, Answering(Sub() form.btnAdd.PerformClick(), DialogResult.OK))
+            Next
         Next
         Assert.Equal(1, Count("Chassis"))
     End Sub
 
-    <Fact>
-    Public Sub NewChassis_CopyFillsTheBoxesAndCopiesTheTickedPositions()
-        Dim main = OpenMain(secondModel:=True)
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub NewChassis_CopyFillsTheBoxesAndCopiesTheTickedPositions(secondModel As Boolean)
+        Dim main = OpenMain(secondModel:=secondModel)
         main.tctrlMain.SelectedTab = main.TabModel
         main.btnNew.PerformClick()
         Dim form = Forms.NewChassis
@@ -129,7 +134,7 @@ Public Class RuleTests
         form.ckboxHPShim.Checked = True
         form.ckboxOCambLnk.Checked = True
         form.btnAdd.PerformClick()
-        Assert.Equal(3, Count("Chassis"))
+        Assert.Equal(If(secondModel, 3, 2), Count("Chassis"))
         For Each table In {"FrHingePinShim", "RrHingePinShim", "FrOuterCamber", "RrOuterCamber"}
             Assert.Equal(4, Count(table))
         Next
