@@ -111,6 +111,7 @@ Partial Class Main
 
     Private Sub btnVariable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVariable.Click
         Dim g As Graphics = picboxModel.CreateGraphics
+        g.Dispose()
         booDraw = False
         ' With booDraw False and booImage True, the next paint shows the resource image instead of
         ' the suspension drawing.
@@ -278,8 +279,9 @@ Partial Class Main
             ' CInt rounds the roll centre height to a whole model unit before it is marked.
             RCMark(myPen2, picboxModel, e.Graphics, 0, CInt(RollCentreY), CInt(D * 1.5), ScFact)
         ElseIf booImage = True Then
-            ' The image set here stays until one of the handlers above disposes and clears it.
-            picboxModel.Image = My.Resources.Variables2
+            ' The image is set once and stays until one of the handlers above disposes and clears
+            ' it; setting it again here would ask for another paint.
+            If picboxModel.Image Is Nothing Then picboxModel.Image = My.Resources.Variables2
         End If
     End Sub
 
@@ -367,6 +369,7 @@ Partial Class Main
             SuspDraw(myPen1, picboxRear, g, noRrHPPos, CType(RrX1, Single), RrY1, noRrICPos, RrX2Y2, noRrOCPos, RrX3Y3, RrX4, RrY4, RrX5, RrY5, RrX6, RrY6, RrX7, RrY7, RrX8, RrY8, RrScFact)
             RCMark(myPen2, picboxRear, e.Graphics, 0, CInt(RrRollCentreY), CInt(D * 1.5), RrScFact)
         End If
+        Redbrush.Dispose()
     End Sub
     ''' <summary>
     ''' This draws the chassis section rotated by Angle degrees about the point XChassI, YChassI,
@@ -402,6 +405,7 @@ Partial Class Main
         ' Setting DashPattern switches the pen to a custom dash style. Resetting it here keeps
         ' later lines drawn with myPen1 solid, though the pen stays red.
         myPen1.DashStyle = Drawing2D.DashStyle.Solid
+        Redbrush.Dispose()
     End Sub
     ''' <summary>
     ''' This draws the level chassis section and the ground. The ground part matches GroundDraw.
@@ -421,6 +425,7 @@ Partial Class Main
         myPen1.DashPattern = New Single() {20.0F, 10.0F, 5.0F, 10.0F}
         g.DrawLine(myPen1, 0, -(RH + 15) * Scale, 0, TD * Scale)
         myPen1.DashStyle = Drawing2D.DashStyle.Solid
+        Redbrush.Dispose()
     End Sub
     Sub SuspDrawAnimate(ByVal MyPen As Pen, ByVal pic As PictureBox, ByVal g As Graphics, ByVal X1 As Single, ByVal Y1 As Single, ByVal X2 As Single, ByVal Y2 As Single, ByVal X3 As Single, ByVal Y3 As Single, ByVal X4 As Double, ByVal Y4 As Double, ByVal X5 As Double, ByVal Y5 As Double, ByVal X6 As Double, ByVal Y6 As Double, ByVal X7 As Double, ByVal Y7 As Double, ByVal X8 As Double, ByVal Y8 As Double, ByVal Scale As Single)
         'suspension picturebox

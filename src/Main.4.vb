@@ -89,6 +89,7 @@ Partial Friend Class Main
 		TireMatrix.Translate(-xa * Scale, -ya * Scale)
 		
 		g.Transform = TireMatrix
+		TyreBrush.Dispose()
 	End Sub
 	
 	Public Sub TireDraw(ByVal TireMatrix As System.Drawing.Drawing2D.Matrix, ByVal MyPen As System.Drawing.Pen, ByVal pic As System.Windows.Forms.PictureBox, ByVal g As System.Drawing.Graphics, ByVal X As Single, ByVal Y As Single, ByVal TD As Single, ByVal TW As Single, ByVal C As Single, ByVal Scale As Single)
@@ -108,6 +109,7 @@ Partial Friend Class Main
 		TireMatrix.Translate(-X * Scale, -Y * Scale)
 		
 		g.Transform = TireMatrix
+		newBrush.Dispose()
 	End Sub
 	
 	Public Sub CrossHair(ByVal MyPen As System.Drawing.Pen, ByVal pic As System.Windows.Forms.PictureBox, ByVal g As System.Drawing.Graphics, ByVal X As Single, ByVal Y As Single, ByVal Dr As Integer, ByVal Sc As Single)
@@ -219,8 +221,9 @@ Partial Friend Class Main
 	
 	Private Sub tboxFrArmAngle_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxFrArmAngle.Leave
 		Dim FrArmAngle As Single
-        ' CSng throws InvalidCastException when the box holds no number, for example when it is
-        ' empty.
+        ' A box left holding no number, for example an empty one, is set to 0 degrees, on which
+        ' CSng cannot fail.
+        If Not IsNumeric(tboxFrArmAngle.Text) Then tboxFrArmAngle.Text = "0"
         FrArmAngle = CSng(tboxFrArmAngle.Text)
 		
 		FrCambGain = CamberGain(FrX1, FrY1a, FrX2, FrY2, FrX3, FrY3, FrX4, FrY4, FrLArm, FrLCambLnk, FrLKing, FrArmAngle)
@@ -230,6 +233,7 @@ Partial Friend Class Main
 	
 	Private Sub tboxRrArmAngle_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxRrArmAngle.Leave
 		Dim RrArmAngle As Single
+        If Not IsNumeric(tboxRrArmAngle.Text) Then tboxRrArmAngle.Text = "0"
         RrArmAngle = CSng(tboxRrArmAngle.Text)
 		
 		RrCambGain = CamberGain(RrX1, RrY1a, RrX2, RrY2, RrX3, RrY3, RrX4, RrY4, RrLArm, RrLCambLnk, RrLKing, RrArmAngle)

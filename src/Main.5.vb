@@ -328,7 +328,7 @@ Partial Class Main
 
             ' With nPos = 4 the passes cover indexes 1 to 3, then 1 to 2, then 1 to 1, after which
             ' sorting stops.
-            If lowest = 1 Then sortedFlag = False 'if the number availabe for comparisons is reduced to < 2, stop sorting.
+            If lowest <= 1 Then sortedFlag = False 'if the number availabe for comparisons is reduced to < 2, stop sorting.
 
             lowest = lowest - 1
         End While
@@ -366,14 +366,16 @@ Partial Class Main
             ' Swap values between swpCountStrt and swpCountEnd based on the first value (0)
             sortedFlag = True
             ' Example with (first, Y) columns (5, 2), (3, 2), (1, 4): indexes 0 to 1 form a run,
-            ' the pass swaps them to (3, 2), (5, 2), and (1, 4) is left alone.
+            ' the first pass swaps them to (3, 2), (5, 2), the next makes no swap, and (1, 4) is
+            ' left alone.
             While sortedFlag
                 Z = XY(0, swpCountStrt) 'sets up initial bubble values
                 Y = XY(1, swpCountStrt)
                 X = XY(2, swpCountStrt)
 
+                ' Passes repeat until one makes no swap.
+                sortedFlag = False
                 For I = swpCountStrt + 1 To swpCountEnd
-                    sortedFlag = False
                     swpCountEnd = I
                     If Z > XY(0, I) Then 'sorting based on the first value
                         XY(0, I - 1) = XY(0, I)
@@ -387,10 +389,8 @@ Partial Class Main
                         Z = XY(0, I)
                         Y = XY(1, I)
                         X = XY(2, I)
-                        sortedFlag = False
                     End If
                 Next
-                If I > swpCountStrt Then sortedFlag = False
             End While
             ' A run of length one leaves swpCountEnd = swpCountStrt, so the start still moves on
             ' by one.

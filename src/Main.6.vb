@@ -111,21 +111,23 @@ Partial Friend Class Main
         Next
         'Sort Large to Small Height positions
         Dim PosValueHght, PosValueCamb As Single
-        ' One swapping pass carries the largest height, with its flag, to the last slot. Heights
-        ' 5, 3, 4 end as 3, 4, 5. Flags move with their heights, so LinkPosition still finds the
-        ' selected position.
-        PosValueHght = FrY1(0, 0)
-        PosValueCamb = FrY1(1, 0)
-        For I = 1 To noFrHPPos - 1
-            If PosValueHght > FrY1(0, I) Then
-                FrY1(0, I - 1) = FrY1(0, I)
-                FrY1(1, I - 1) = FrY1(1, I)
-                FrY1(0, I) = PosValueHght
-                FrY1(1, I) = PosValueCamb
-            Else
-                PosValueHght = FrY1(0, I)
-                PosValueCamb = FrY1(1, I)
-            End If
+        ' Each swapping pass carries the largest remaining height, with its flag, towards the last
+        ' slot, and one pass per position sorts them all: heights 5, 4, 3 end as 3, 4, 5. Flags move
+        ' with their heights, so LinkPosition still finds the selected position.
+        For J = 1 To noFrHPPos - 1
+            PosValueHght = FrY1(0, 0)
+            PosValueCamb = FrY1(1, 0)
+            For I = 1 To noFrHPPos - 1
+                If PosValueHght > FrY1(0, I) Then
+                    FrY1(0, I - 1) = FrY1(0, I)
+                    FrY1(1, I - 1) = FrY1(1, I)
+                    FrY1(0, I) = PosValueHght
+                    FrY1(1, I) = PosValueCamb
+                Else
+                    PosValueHght = FrY1(0, I)
+                    PosValueCamb = FrY1(1, I)
+                End If
+            Next
         Next
 
         ' SortPositions returns Object, so the cast restores the array. With only the base entry
@@ -232,20 +234,21 @@ Partial Friend Class Main
 
         'Sort Large to Small Height positions
         Dim PosValueHght, PosValueCamb As Single
-        ' This is the same single pass as the front. It carries the largest height and its flag to
-        ' the last slot.
-        PosValueHght = RrY1(0, 0)
-        PosValueCamb = RrY1(1, 0)
-        For I = 1 To noRrHPPos - 1
-            If PosValueHght > RrY1(0, I) Then
-                RrY1(0, I - 1) = RrY1(0, I)
-                RrY1(1, I - 1) = RrY1(1, I)
-                RrY1(0, I) = PosValueHght
-                RrY1(1, I) = PosValueCamb
-            Else
-                PosValueHght = RrY1(0, I)
-                PosValueCamb = RrY1(1, I)
-            End If
+        ' These are the same passes as the front's, carrying each height with its flag.
+        For J = 1 To noRrHPPos - 1
+            PosValueHght = RrY1(0, 0)
+            PosValueCamb = RrY1(1, 0)
+            For I = 1 To noRrHPPos - 1
+                If PosValueHght > RrY1(0, I) Then
+                    RrY1(0, I - 1) = RrY1(0, I)
+                    RrY1(1, I - 1) = RrY1(1, I)
+                    RrY1(0, I) = PosValueHght
+                    RrY1(1, I) = PosValueCamb
+                Else
+                    PosValueHght = RrY1(0, I)
+                    PosValueCamb = RrY1(1, I)
+                End If
+            Next
         Next
 
         If noRrICPos > 1 Then RrX2Y2 = CType(SortPositions(RrX2Y2, noRrICPos), Double(,))
@@ -342,6 +345,8 @@ Partial Friend Class Main
     End Sub
 
     Private Sub tboxFrRHght_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxFrRHght.Leave
+        ' A box left holding no number gets back the value in use.
+        If Not IsNumeric(tboxFrRHght.Text) Then tboxFrRHght.Text = FrRideHght
         FrRHghtChange()
     End Sub
 
@@ -407,6 +412,7 @@ Partial Friend Class Main
     End Sub
 
     Private Sub tboxRrRHght_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxRrRHght.Leave
+        If Not IsNumeric(tboxRrRHght.Text) Then tboxRrRHght.Text = RrRideHght
         RrRHghtChange()
     End Sub
 
@@ -463,6 +469,7 @@ Partial Friend Class Main
     End Sub
 
     Private Sub tboxFrCamber_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxFrCamber.Leave
+        If Not IsNumeric(tboxFrCamber.Text) Then tboxFrCamber.Text = FrCamb
         FrCamberChange()
     End Sub
 
@@ -522,6 +529,7 @@ Partial Friend Class Main
     End Sub
 
     Private Sub tboxRrCamber_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxRrCamber.Leave
+        If Not IsNumeric(tboxRrCamber.Text) Then tboxRrCamber.Text = RrCamb
         RrCamberChange()
     End Sub
 End Class

@@ -74,6 +74,7 @@ Partial Friend Class Main
     ''' </summary>
     Private Sub tboxFrTDia_Leave(ByVal sender As Object, _
                  ByVal e As System.EventArgs) Handles tboxFrTDia.Leave
+        If Not IsNumeric(tboxFrTDia.Text) Then tboxFrTDia.Text = FrTDia
         FrTDiaChange()
     End Sub
 
@@ -135,6 +136,7 @@ Partial Friend Class Main
 
     Private Sub tboxRrTDia_Leave(ByVal sender As Object, _
                  ByVal e As System.EventArgs) Handles tboxRrTDia.Leave
+        If Not IsNumeric(tboxRrTDia.Text) Then tboxRrTDia.Text = RrTDia
         RrTDiaChange()
     End Sub
 
@@ -193,6 +195,7 @@ Partial Friend Class Main
 
     Private Sub tboxFrTWidth_Leave(ByVal sender As Object, _
                 ByVal e As System.EventArgs) Handles tboxFrTWidth.Leave
+        If Not IsNumeric(tboxFrTWidth.Text) Then tboxFrTWidth.Text = FrTwidth
         FrTWidthChange()
     End Sub
 
@@ -242,7 +245,8 @@ Partial Friend Class Main
             FrY4 = CircInt(3)
         End If
 
-        DeltaX = DeltaY - FrX4
+        ' The upright follows point 4, so every upright point moves by point 4's correction.
+        DeltaX = FrX4 - DeltaY
         DeltaY = 0
         For I = 0 To noFrOCPos - 1
             FrX3Y3(0, I) = FrX3Y3(0, I) + DeltaX
@@ -267,6 +271,7 @@ Partial Friend Class Main
 
     Private Sub tboxRrTWidth_Leave(ByVal sender As Object, _
                  ByVal e As System.EventArgs) Handles tboxRrTWidth.Leave
+        If Not IsNumeric(tboxRrTWidth.Text) Then tboxRrTWidth.Text = RrTwidth
         RrTWidthChange()
     End Sub
 
@@ -312,7 +317,7 @@ Partial Friend Class Main
             RrX4 = CircInt(1)
             RrY4 = CircInt(3)
         End If
-        DeltaX = DeltaY - RrX4
+        DeltaX = RrX4 - DeltaY
         DeltaY = 0
         For I = 0 To noRrOCPos - 1
             RrX3Y3(0, I) = RrX3Y3(0, I) + DeltaX
@@ -622,17 +627,17 @@ Partial Friend Class Main
 
         ' Atan only returns -90..90 degrees, so a point left of the centre gets 180 added to
         ' recover its full angle. A point within 0.0001 horizontally of the centre is given a
-        ' gradient of 90, which avoids dividing by a near-zero dx.
+        ' gradient of 90 above the centre and -90 below it, which avoids dividing by a near-zero dx.
         If xc > x Then
             If Math.Abs(xc - x) < 0.0001 Then
-                Gradient = 90
+                Gradient = 90 * Math.Sign(y - yc)
             Else
                 Gradient = 180 + System.Math.Atan((y - yc) / (x - xc)) * _
                 180 / System.Math.PI
             End If
         Else
             If Math.Abs(xc - x) < 0.0001 Then
-                Gradient = 90
+                Gradient = 90 * Math.Sign(y - yc)
             Else
                 Gradient = System.Math.Atan((y - yc) / (x - xc)) * 180 / _
                 System.Math.PI

@@ -52,6 +52,8 @@ Partial Friend Class Main
                         If ChassID = NewChassID Then Exit For
                         ChassisBindingSource.MoveNext()
                     Next
+                    ' A setup whose model is no longer stored is reported, and none of it is loaded.
+                    If ChassID <> NewChassID Then Throw New Exception("No model with ID " & NewChassID & " is in the data base.")
 
 
                     'get front values line by line and assing values to controls
@@ -180,7 +182,7 @@ Partial Friend Class Main
                 .WriteLine(RrOCPos) 'save rear upright pos values
 
                 'save setup notes
-                .WriteLine(SNotes)
+                .Write(SNotes)
 
             End With
 

@@ -45,10 +45,12 @@ Public Class JobTests
         main.rbtnRear.PerformClick()
         Assert.Equal("6", main.tboxRideHght.Text)
         main.btnVariable.PerformClick()
-        ' Refresh paints once; the variables view sets its image on every paint, which asks for
-        ' another, so a pumped message loop never runs dry here.
         main.picboxModel.Refresh()
-        Assert.NotNull(main.picboxModel.Image)
+        Dim image = main.picboxModel.Image
+        Assert.NotNull(image)
+        ' A later paint keeps the image it has.
+        main.picboxModel.Refresh()
+        Assert.Same(image, main.picboxModel.Image)
         main.btnModel.PerformClick()
         Assert.Null(main.picboxModel.Image)
         main.rbtnFront.PerformClick()
@@ -191,11 +193,20 @@ Public Class JobTests
         Dim main = OpenMain()
         For Each change In {(main.tboxFrRHght, "6", main.FrRollCentre), (main.tboxFrCamber, "1", main.FrRollCentre),
                             (main.tboxFrTDia, "62", main.FrRollCentre), (main.tboxFrTWidth, "28", main.FrRollCentre),
-                            (main.tboxRrRHght, "7", main.RrRollCentre), (main.tboxRrCamber, "0", main.RrRollCentre),
-                            (main.tboxRrTDia, "62", main.RrRollCentre), (main.tboxRrTWidth, "28", main.RrRollCentre)}
+                            (main.tboxRrRHght, "7", main.RrRollCentre), (main.tboxRrTWidth, "28", main.RrRollCentre),
+                            (main.tboxRrTDia, "62", main.RrRollCentre), (main.tboxRrCamber, "0", main.RrRollCentre)}
             Dim before = change.Item3.Text
+            Dim value = change.Item1.Text
+            Leave(change.Item1, "x")
+            Assert.Equal(value, change.Item1.Text)
+            Assert.Equal(before, change.Item3.Text)
+            ' The upright moves as one piece: its arm pivot 4 stays as far from its pivot 6.
+            Dim side = change.Item1.Name.Substring(4, 2)
+            Dim upright = Function() Math.Sqrt((CDbl(Field(main, side & "X6")) - CDbl(Field(main, side & "X4"))) ^ 2 + (CDbl(Field(main, side & "Y6")) - CDbl(Field(main, side & "Y4"))) ^ 2)
+            Dim length = upright()
             Leave(change.Item1, change.Item2)
             Assert.NotEqual(before, change.Item3.Text)
+            Assert.Equal(length, upright(), 4)
         Next
     End Sub
 
@@ -208,6 +219,9 @@ Public Class JobTests
         Leave(main.tboxRrArmAngle, "10")
         Assert.True(Number(main.lblFrCGain.Text) > front)
         Assert.True(Number(main.lblRrCGain.Text) > rear)
+        Leave(main.tboxFrArmAngle, "")
+        Assert.Equal("0", main.tboxFrArmAngle.Text)
+        Assert.Equal(0, Number(main.lblFrCGain.Text), 6)
     End Sub
 
     <Fact>
@@ -258,9 +272,12 @@ Public Class JobTests
         Assert.Equal(3.93, Number(main.FrRollCentre.Text), 2)
         Assert.StartsWith("soft springs", main.SNotes)
 
-        IO.File.WriteAllText(file, "not a setup")
-        Dim seen = Answering(Sub() main.btnLoadSetup.PerformClick(), file, DialogResult.OK)
-        Assert.StartsWith("Cannot read file from disk", seen(1))
+        For Each content In {"not a setup", "Gone Car,9" & vbLf & "8,0,64,26"}
+            IO.File.WriteAllText(file, content)
+            Dim seen = Answering(Sub() main.btnLoadSetup.PerformClick(), file, DialogResult.OK)
+            Assert.StartsWith("Cannot read file from disk", seen(1))
+        Next
+        Assert.Equal("5", main.tboxFrRHght.Text)
     End Sub
 
     <Fact>

@@ -47,16 +47,31 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub SortPositions_OrdersByHeightThenByXKeepingEachFlag()
+    Public Sub RotateTrans_TurnsPointsAboveAndBelowTheCentreTheRightWay()
         Dim main = OpenMain()
-        ' Columns (x, y, flag): (1, 6, 0), (5, 2, 1), (3, 2, 0), (0, 4, 0).
-        Dim positions(,) As Double = {{1, 5, 3, 0}, {6, 2, 2, 4}, {0, 1, 0, 0}}
-        Dim sorted = CType(main.SortPositions(positions, 4), Double(,))
-        Assert.Equal(New Double(,) {{3, 5, 0, 1}, {2, 2, 4, 6}, {0, 1, 0, 0}}, sorted)
+        Dim rotate = GetType(Main).GetMethod("RotateTrans", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        ' About (0, 10) by 90 degrees anticlockwise: (0, 0) below goes to (10, 10), (0, 20) above to (-10, 10).
+        For Each point In {(0.0, 10.0), (20.0, -10.0)}
+            Dim args As Object() = {0.0, 10.0, 90.0, 0.0, point.Item1}
+            rotate.Invoke(main, args)
+            Assert.Equal(point.Item2, CDbl(args(3)), 6)
+            Assert.Equal(10.0, CDbl(args(4)), 6)
+        Next
     End Sub
 
     <Fact>
-    Public Sub HingePinHeights_OnePassCarriesTheFlagWithItsHeight()
+    Public Sub SortPositions_OrdersByHeightThenByXKeepingEachFlag()
+        Dim main = OpenMain()
+        ' Columns (x, y, flag): (1, 6, 0), (5, 2, 1), (4, 2, 0), (3, 2, 0), (0, 4, 0).
+        Dim positions(,) As Double = {{1, 5, 4, 3, 0}, {6, 2, 2, 2, 4}, {0, 1, 0, 0, 0}}
+        Dim sorted = CType(main.SortPositions(positions, 5), Double(,))
+        Assert.Equal(New Double(,) {{3, 4, 5, 0, 1}, {2, 2, 2, 4, 6}, {0, 0, 1, 0, 0}}, sorted)
+        Dim one(,) As Double = {{1}, {6}, {1}}
+        Assert.Equal(New Double(,) {{1}, {6}, {1}}, CType(main.SortPositions(one, 1), Double(,)))
+    End Sub
+
+    <Fact>
+    Public Sub HingePinHeights_SortCarriesTheFlagWithItsHeight()
         Dim main = OpenMain()
         ' Shims of -1 and 2 on Y1 = 10: heights 10 (chosen), 9, 12 become 9, 10 (chosen), 12.
         main.RCCarDataSet.FrHingePinShim(0).ShimThk = -1
