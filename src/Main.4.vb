@@ -556,14 +556,18 @@ Partial Friend Class Main
 	End Function
 	
 	Private Sub tboxCarWidth_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxCarWidth.Leave
+        ' A box left holding no number reads its stored value back first.
+        If Not IsNumeric(tboxCarWidth.Text) Then tboxCarWidth.DataBindings("Text").ReadValue()
         MainUpdate()
 	End Sub
 	
 	Private Sub tboxChassWidth_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxChassWidth.Leave
+        If Not IsNumeric(tboxChassWidth.Text) Then tboxChassWidth.DataBindings("Text").ReadValue()
         MainUpdate()
 	End Sub
 	
 	Private Sub tboxChassThk_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tboxChassThk.Leave
+        If Not IsNumeric(tboxChassThk.Text) Then tboxChassThk.DataBindings("Text").ReadValue()
         MainUpdate()
     End Sub
 

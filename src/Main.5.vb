@@ -8,6 +8,8 @@ Partial Class Main
     ''' are still recalculated.
     ''' </summary>
     Private Sub tboxTWidth_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxTWidth.Leave
+        ' A box left holding no number reads its stored value back first.
+        If Not IsNumeric(tboxTWidth.Text) Then tboxTWidth.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("TireWidth") = tboxTWidth.Text
             tboxFrTWidth.Text = tboxTWidth.Text
@@ -23,6 +25,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxTWidth.Select()
     End Sub
     Private Sub tboxTDia_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxTDia.Leave
+        If Not IsNumeric(tboxTDia.Text) Then tboxTDia.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("TireDia") = tboxTDia.Text
             tboxFrTDia.Text = tboxTDia.Text
@@ -35,6 +38,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxTDia.Select()
     End Sub
     Private Sub tboxCamb_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxCamb.Leave
+        If Not IsNumeric(tboxCamb.Text) Then tboxCamb.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("Camber") = tboxCamb.Text
             tboxFrCamber.Text = tboxCamb.Text
@@ -47,6 +51,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxCamb.Select()
     End Sub
     Private Sub tboxRideHght_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxRideHght.Leave
+        If Not IsNumeric(tboxRideHght.Text) Then tboxRideHght.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("RideHght") = tboxRideHght.Text
             tboxFrRHght.Text = tboxRideHght.Text
@@ -62,6 +67,7 @@ Partial Class Main
     ''' Same pattern as tboxTWidth_Leave, but this field has no mirrored box on the side panels.
     ''' </summary>
     Private Sub tboxX1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxX1.Leave
+        If Not IsNumeric(tboxX1.Text) Then tboxX1.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("X1") = tboxX1.Text
         ElseIf rbtnRear.Checked = True Then
@@ -72,6 +78,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxX1.Select()
     End Sub
     Private Sub tboxY1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxY1.Leave
+        If Not IsNumeric(tboxY1.Text) Then tboxY1.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("Y1") = tboxY1.Text
         ElseIf rbtnRear.Checked = True Then
@@ -82,6 +89,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxY1.Select()
     End Sub
     Private Sub tboxLarm_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxLarm.Leave
+        If Not IsNumeric(tboxLarm.Text) Then tboxLarm.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("Larm") = tboxLarm.Text
         ElseIf rbtnRear.Checked = True Then
@@ -92,6 +100,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxLarm.Select()
     End Sub
     Private Sub tboxX2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxX2.Leave
+        If Not IsNumeric(tboxX2.Text) Then tboxX2.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("X2") = tboxX2.Text
         ElseIf rbtnRear.Checked = True Then
@@ -102,6 +111,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxX2.Select()
     End Sub
     Private Sub tboxY2_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxY2.Leave
+        If Not IsNumeric(tboxY2.Text) Then tboxY2.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("Y2") = tboxY2.Text
         ElseIf rbtnRear.Checked = True Then
@@ -112,6 +122,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxY2.Select()
     End Sub
     Private Sub tboxLCamblnk_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxLCamblnk.Leave
+        If Not IsNumeric(tboxLCamblnk.Text) Then tboxLCamblnk.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("LCambLnk") = tboxLCamblnk.Text
         ElseIf rbtnRear.Checked = True Then
@@ -122,6 +133,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxLCamblnk.Select()
     End Sub
     Private Sub tboxLKing_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxLKing.Leave
+        If Not IsNumeric(tboxLKing.Text) Then tboxLKing.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("LKing") = tboxLKing.Text
         ElseIf rbtnRear.Checked = True Then
@@ -132,6 +144,7 @@ Partial Class Main
         If RrRollCentreY = 0 Then tboxLKing.Select()
     End Sub
     Private Sub tboxLAxle_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tboxLAxle.Leave
+        If Not IsNumeric(tboxLAxle.Text) Then tboxLAxle.DataBindings("Text").ReadValue()
         If rbtnFront.Checked = True Then
             FrSuspensionBindingSource.Current("LAxle") = tboxLAxle.Text
         ElseIf rbtnRear.Checked = True Then

@@ -33,6 +33,9 @@ Public Class JobTests
         Dim main = OpenMain()
         main.tctrlMain.SelectedTab = main.TabModel
         Assert.Equal("20", main.tboxX1.Text)
+        ' A box left holding no number gets its stored value back.
+        Leave(main.tboxX1, "x")
+        Assert.Equal("20", main.tboxX1.Text)
         Leave(main.tboxX1, "22")
         Assert.Equal(22, main.RCCarDataSet.FrSuspension(0).X1)
         Assert.NotEqual(3.93, Math.Round(Number(main.FrRollCentre.Text), 2))
