@@ -51,6 +51,8 @@ Public Class FrHingePinShim
         Else
             If Me.Validate Then
                 Me.Validate()
+                ' The grid's empty new row, when it is current, is dropped rather than stored.
+                If Me.FrHingePinShimDataGridView.CurrentRow.IsNewRow Then Me.FrSuspensionFrHingePinShimBindingSource.CancelEdit()
                 Me.FrSuspensionFrHingePinShimBindingSource.EndEdit()
                 rc = Me.FrHingePinShimTableAdapter.Update(Me.RCCarDataSet)
 

@@ -55,6 +55,8 @@ Public Class FrInnerCamb
         Else
             If Me.Validate Then
                 Me.Validate()
+                ' The grid's empty new row, when it is current, is dropped rather than stored.
+                If Me.FrInnerCamberDataGridView.CurrentRow.IsNewRow Then Me.FrInnerCamberBindingSource.CancelEdit()
                 ' Commits the pending grid row into the dataset so UpdateAll sends it.
                 Me.FrInnerCamberBindingSource.EndEdit()
                 Dim dambertotal As Integer = Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)

@@ -44,6 +44,8 @@ Public Class FrOuterCamb
             ' The Validate method fires the Validating and Validated events 
             ' for the control with the focus and then the DataGridView control.
             Me.Validate()
+            ' The grid's empty new row, when it is current, is dropped rather than stored.
+            If Me.FrOuterCamberDataGridView.CurrentRow.IsNewRow Then Me.FrOuterCamberBindingSource.CancelEdit()
             ' Commits the pending grid edit so UpdateAll sees it.
             Me.FrOuterCamberBindingSource.EndEdit()
             ' Main refills its own copy afterwards so it sees the saved rows.

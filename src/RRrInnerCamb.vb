@@ -62,6 +62,8 @@ Public Class RRrInnerCamb
         If Me.Validate Then
             Me.Validate()
 
+            ' The grid's empty new row, when it is current, is dropped rather than stored.
+            If Me.RrInnerCamberDataGridView.CurrentRow.IsNewRow Then Me.RrInnerCamberBindingSource.CancelEdit()
             ' This commits the current row to the dataset; otherwise UpdateAll would not see it.
             Me.RrInnerCamberBindingSource.EndEdit()
 

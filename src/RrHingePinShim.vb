@@ -49,6 +49,8 @@ Public Class RrHingePinShim
         End If
         If Me.Validate Then
             Me.Validate()
+            ' The grid's empty new row, when it is current, is dropped rather than stored.
+            If RrHingePinShimDataGridView.CurrentRow.IsNewRow Then RrHingePinShimBindingSource.CancelEdit()
             ' Commits the cell still being edited so UpdateAll writes it.
             RrHingePinShimBindingSource.EndEdit()
             Dim RowsAffected As Integer = TableAdapterManager.UpdateAll(Me.RcCarDataSet)

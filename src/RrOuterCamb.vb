@@ -52,6 +52,8 @@ Public Class RrOuterCamb
         End If
         If Me.Validate Then
             Validate()
+            ' The grid's empty new row, when it is current, is dropped rather than stored.
+            If Me.RrOuterCamberDataGridView.CurrentRow.IsNewRow Then Me.RrOuterCamberBindingSource.CancelEdit()
             ' Commits any pending grid edit into the DataSet before UpdateAll writes it.
             Me.RrOuterCamberBindingSource.EndEdit()
             Dim rowsAffected = Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)

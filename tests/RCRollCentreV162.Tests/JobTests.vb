@@ -174,13 +174,14 @@ Public Class JobTests
         Assert.Equal(2, Count(table))
         Assert.Equal(2, main.RCCarDataSet.Tables(table).Rows.Count)
 
-        ' Delete on the grid's empty new row removes nothing.
+        ' On the grid's empty new row, Delete removes nothing and Save stores nothing.
         open()
         grid.CurrentCell = grid(0, grid.RowCount - 1)
         Dim rows = grid.RowCount
         Assert.Single(Answering(Sub() click("btnDelete"), DialogResult.Yes))
         Assert.Equal(rows, grid.RowCount)
-        click(If(button = "btnInner", "btnExit", "btnCancel"))
+        click("btnAdd")
+        Assert.False(form.Visible)
         Assert.Equal(2, Count(table))
     End Sub
 
