@@ -95,7 +95,7 @@ Public Class FrHingePinShim
         Dim mymatrix As Matrix
 
         Dim i, j, k, l As Integer
-        Dim ZF, X0, XP1 As Single
+        Dim ShimThk, MinThk, MaxThk As Single
         Dim PlotMargin As Integer
 
         ' RowCount includes the empty new row at the bottom, so the data rows are 0 to NumRows -
@@ -110,7 +110,7 @@ Public Class FrHingePinShim
 
         ' Both limits start at zero, so the plotted range always includes the zero position marked
         ' by the centre mark.
-        X0 = 0.0 : XP1 = 0
+        MinThk = 0.0 : MaxThk = 0
 
         'Get the max and min values of Front Type
         If NumRows > 1 Then
@@ -118,18 +118,18 @@ Public Class FrHingePinShim
                 ' A row whose thickness is still empty is not plotted.
                 If IsDBNull(DG(0, i - 1).Value) Then Continue For
                 'Get the value of the next shim thickness from the datagrid view
-                ZF = CSng(DG(0, i - 1).Value)
-                If ZF < X0 Then
-                    X0 = ZF
+                ShimThk = CSng(DG(0, i - 1).Value)
+                If ShimThk < MinThk Then
+                    MinThk = ShimThk
                 End If
-                If ZF > XP1 Then
-                    XP1 = ZF
+                If ShimThk > MaxThk Then
+                    MaxThk = ShimThk
                 End If
             Next
             ' If every shim is zero the range would be zero, which would divide by zero when
             ' computing ScFact.
-            If X0 = XP1 And X0 = 0 Then
-                XP1 = 1
+            If MinThk = MaxThk And MinThk = 0 Then
+                MaxThk = 1
             End If
         End If
 
@@ -138,7 +138,7 @@ Public Class FrHingePinShim
         Else
             ' Pixels per unit of thickness, e.g. a 150 px box has a margin of 15 and a plot height
             ' of 120, so shims from 0 to 2 give ScFact = 60.
-            ScFact = CInt((YPictSize - 2 * PlotMargin) / (XP1 - X0))
+            ScFact = CInt((YPictSize - 2 * PlotMargin) / (MaxThk - MinThk))
         End If
 
         j = PlotMargin : k = CInt(YPictSize - PlotMargin)
@@ -156,15 +156,15 @@ Public Class FrHingePinShim
             Call CentreMark(mymatrix, myPen1, PictureBox2, e.Graphics, i, j, D)
         Else
             i = CInt(Int(XPictSize - 2 * PlotMargin) / 2)
-            ' Zero thickness sits at -X0 * ScFact, above the bottom edge when there are negative
+            ' Zero thickness sits at -MinThk * ScFact, above the bottom edge when there are negative
             ' shims.
-            j = CInt(-X0 * ScFact)
+            j = CInt(-MinThk * ScFact)
             Call CentreMark(mymatrix, myPen1, PictureBox2, e.Graphics, i, j, D)
 
             For l = 1 To NumRows - 1
                 If IsDBNull(DG(0, l - 1).Value) Then Continue For
                 i = CInt(Int(XPictSize - 2 * PlotMargin) / 2)
-                j = (DG(0, l - 1).Value - X0) * ScFact
+                j = (DG(0, l - 1).Value - MinThk) * ScFact
                 Call Cross(myPen1, PictureBox2, e.Graphics, i, j, D)
             Next
         End If

@@ -17,10 +17,10 @@ Public Class FrInnerCamb
 
         'Position Datagrid to suit the current chassis
         'identify current suspension ID
-        Dim oV As Object
-        oV = Main.FrSuspensionBindingSource.Current
-        Dim rCR As RCCarDataSet.FrSuspensionRow
-        Dim lngSuspId As Integer = oV("SuspID")
+        Dim SuspView As Object
+        SuspView = Main.FrSuspensionBindingSource.Current
+        Dim SuspRow As RCCarDataSet.FrSuspensionRow
+        Dim SuspId As Integer = SuspView("SuspID")
         Dim i As Integer = 0
 
         ' Step the parent binding source forward in step with row index i until it sits on the
@@ -28,11 +28,11 @@ Public Class FrInnerCamb
         ' FrSuspension_FrInnerCamber relation, so it then lists only that suspension's positions.
         ' This relies on the binding source and the table sharing the same row order.
         Me.FrSuspensionBindingSource.MoveFirst()
-        rCR = Me.RCCarDataSet.FrSuspension(i)
-        While rCR.SuspID <> lngSuspId
+        SuspRow = Me.RCCarDataSet.FrSuspension(i)
+        While SuspRow.SuspID <> SuspId
             Me.FrSuspensionBindingSource.MoveNext()
             i += 1
-            rCR = Me.RCCarDataSet.FrSuspension(i)
+            SuspRow = Me.RCCarDataSet.FrSuspension(i)
         End While
         ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
         ' given its binding source here, after Fill, and not in InitializeComponent.
@@ -104,10 +104,10 @@ Public Class FrInnerCamb
     End Sub
 
     Private Sub PictureBox2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox2.Paint
-        Dim XOrign, YOrign, U As Integer
-        Dim XY, Ch As Double
-        Dim XMin, YMIn, XMax, YMax As Single
-        Dim MA As System.Drawing.Drawing2D.Matrix
+        Dim XOrigin, YOrigin, PlotMargin As Integer
+        Dim XScFact, YScFact As Double
+        Dim XMin, YMin, XMax, YMax As Single
+        Dim myMatrix As System.Drawing.Drawing2D.Matrix
         Dim X1, Y1 As Integer
         Dim X1S, Y1S As Single
         Dim gr As Graphics
@@ -118,10 +118,10 @@ Public Class FrInnerCamb
         XPictSize = PictureBox2.Width
         YPictSize = PictureBox2.Height
         ' Margin of a tenth of the width on each side: 15 pixels for a 150 pixel box.
-        U = CInt(Int(0.1 * XPictSize))      'Offset for drawing area
+        PlotMargin = CInt(Int(0.1 * XPictSize))      'Offset for drawing area
         XMin = 0.0
         XMax = 0.0
-        YMIn = 0.0
+        YMin = 0.0
         YMax = 0.0
 
         'Determine the size of the bounding rectangle
@@ -136,13 +136,13 @@ Public Class FrInnerCamb
                 If X1S > XMax Then XMax = X1S
                 'Determine Min/Max Y values
                 Y1S = myDGV(1, iRow - 1).Value
-                If Y1S < YMIn Then YMIn = Y1S
+                If Y1S < YMin Then YMin = Y1S
                 If Y1S > YMax Then YMax = Y1S
             Next
             ' Because the bounds start at zero, the range is zero only when every offset is zero;
             ' widening it to 1 avoids dividing by zero below.
             If XMin = XMax And XMin = 0.0 Then XMax = 1.0
-            If YMIn = YMax And YMIn = 0.0 Then YMax = 1.0
+            If YMin = YMax And YMin = 0.0 Then YMax = 1.0
 
         End If
 
@@ -153,44 +153,44 @@ Public Class FrInnerCamb
         If nRows <= 1 Then
             ScFact = 1                                                      'Arbitrary value for rendering process
         Else
-            ' Example: a 150 pixel box gives U = 15 and 120 pixels to fill. Offsets from -3 to 5
+            ' Example: a 150 pixel box gives PlotMargin = 15 and 120 pixels to fill. Offsets from -3 to 5
             ' give 120/8 = 15 and vertical 0 to 4 give 30; the smaller, 15, is kept so both axes
             ' fit.
-            XY = (XPictSize - 2 * U) / (XMax - XMin)         'Horizontal scale factor
-            Ch = (YPictSize - 2 * U) / (YMax - YMIn)         'Vertical scale factor
-            If XY > Ch Then
-                ScFact = CInt(Ch)
+            XScFact = (XPictSize - 2 * PlotMargin) / (XMax - XMin)         'Horizontal scale factor
+            YScFact = (YPictSize - 2 * PlotMargin) / (YMax - YMin)         'Vertical scale factor
+            If XScFact > YScFact Then
+                ScFact = CInt(YScFact)
             Else
-                ScFact = CInt(XY)
+                ScFact = CInt(XScFact)
             End If
         End If
 
         'Determine the Origin to allow for margins
-        XOrign = U
-        YOrign = YPictSize - U
+        XOrigin = PlotMargin
+        YOrigin = YPictSize - PlotMargin
         ' Moves the origin to the lower left margin and flips y so positive vertical offsets plot
         ' upwards.
-        MA = New Drawing2D.Matrix(1, 0, 0, -1, XOrign, YOrign)   'Transform coordinates using XOrign and YOrign and yAxis flip
-        gr.Transform = MA
-        MA.Dispose()
+        myMatrix = New Drawing2D.Matrix(1, 0, 0, -1, XOrigin, YOrigin)   'Transform coordinates using XOrigin and YOrigin and yAxis flip
+        gr.Transform = myMatrix
+        myMatrix.Dispose()
 
         'Plot the data
         myPen1.Width = 1
         If nRows <= 1 Then
             ' With no data only the hub centre is drawn, mid way inside the margins: 60, 60 for a
             ' 150 pixel box.
-            X1 = CInt(Int(XPictSize - 2 * U) / 2)                           'mid width of actual Picturebox
-            Y1 = CInt(Int(YPictSize - 2 * U) / 2)                           'mid height of actual Picturebox
+            X1 = CInt(Int(XPictSize - 2 * PlotMargin) / 2)                           'mid width of actual Picturebox
+            Y1 = CInt(Int(YPictSize - 2 * PlotMargin) / 2)                           'mid height of actual Picturebox
             CentreMark(myPen1, PictureBox2, e.Graphics, X1, Y1, D)  'plot the hub centre
         Else
             ' The hub centre is offset (0,0); with XMin -3 and ScFact 15 it lands at x = 45.
             X1 = CInt(-XMin * ScFact)                                          'Set origin to be minimum coordinates
-            Y1 = CInt(-YMIn * ScFact)                                          'Set origin to be minimum coordinates
+            Y1 = CInt(-YMin * ScFact)                                          'Set origin to be minimum coordinates
             CentreMark(myPen1, PictureBox2, e.Graphics, X1, Y1, D)  'plot the hub centre
             For iRow = 1 To nRows - 1
                 If IsDBNull(myDGV(0, iRow - 1).Value) OrElse IsDBNull(myDGV(1, iRow - 1).Value) Then Continue For
                 X1 = (myDGV(0, iRow - 1).Value - XMin) * ScFact    'rescale the coordinates using the scale factor
-                Y1 = (myDGV(1, iRow - 1).Value - YMIn) * ScFact    'rescale the coordinates using the scale factor
+                Y1 = (myDGV(1, iRow - 1).Value - YMin) * ScFact    'rescale the coordinates using the scale factor
                 Cross(myPen1, PictureBox2, e.Graphics, X1, Y1, D)
             Next
         End If

@@ -102,10 +102,10 @@ Public Class FrOuterCamb
         ' Plot margin of a tenth of the width on each side, 15 pixels for the 150-pixel box.
         Dim Offset As Integer = Int(0.1 * XPictSize)
         Dim Rowi As Integer
-        Dim ScFactianX As Double
-        Dim ScFactianY As Double
-        Dim TestValueX As Integer
-        Dim TestValueY As Integer
+        Dim XScFact As Double
+        Dim YScFact As Double
+        Dim XPos As Integer
+        Dim YPos As Integer
 
         If RowCount > 1 Then   'find minimum and maximum values of X and Y coords
             ' The grid's RowCount includes its empty new-entry row, hence RowCount - 1.
@@ -151,44 +151,44 @@ Public Class FrOuterCamb
             ' pixels. X from -2 to 4 mm gives 120 / 6 = 20 and Y from 0 to 3 mm gives 40. The
             ' smaller value, 20, is kept so neither axis is clipped. Assigning it to the Integer
             ' ScFact rounds it.
-            ScFactianX = (XPictSize - 2 * Offset) / (MaxX - MinX)     'this defines the pixels/mm. 
-            ScFactianY = (YPictSize - 2 * Offset) / (MaxY - MinY)
-            If ScFactianX > ScFactianY Then
-                ScFact = ScFactianY
+            XScFact = (XPictSize - 2 * Offset) / (MaxX - MinX)     'this defines the pixels/mm. 
+            YScFact = (YPictSize - 2 * Offset) / (MaxY - MinY)
+            If XScFact > YScFact Then
+                ScFact = YScFact
             Else
-                ScFact = ScFactianX
+                ScFact = XScFact
             End If
         End If
 
 
         ' Set the Transform property: origin near the bottom-left corner, Y axis pointing upwards.
-        Dim x3 As Integer = Offset
-        Dim y3 As Integer = YPictSize - Offset
+        Dim XOrigin As Integer = Offset
+        Dim YOrigin As Integer = YPictSize - Offset
         Dim Matrix1 As System.Drawing.Drawing2D.Matrix
         ' Flips the Y axis and moves the origin to the Offset margin at the bottom-left, so larger
         ' vertical offsets plot higher.
-        Matrix1 = New Drawing2D.Matrix(1.0F, 0.0F, 0.0F, -1.0F, x3, y3)
+        Matrix1 = New Drawing2D.Matrix(1.0F, 0.0F, 0.0F, -1.0F, XOrigin, YOrigin)
         g.Transform = Matrix1
         myPen1.Width = 1
 
         If RowCount <= 1 Then                                'cross at centre of picture box if no movement or only one point to draw
             ' For a 150-pixel box, (150 - 30) / 2 = 60, which lands at the box centre once the
             ' transform adds Offset.
-            TestValueX = Int(XPictSize - 2 * Offset) / 2
-            TestValueY = Int(YPictSize - 2 * Offset) / 2
-            CentreMark(myPen1, PictureBox2, e.Graphics, TestValueX, TestValueY, Dr)
+            XPos = Int(XPictSize - 2 * Offset) / 2
+            YPos = Int(YPictSize - 2 * Offset) / 2
+            CentreMark(myPen1, PictureBox2, e.Graphics, XPos, YPos, Dr)
         Else
 
             ' The reference position sits MinX and MinY away from the lower-left corner of the
             ' drawable area.
-            TestValueX = (0 - MinX) * ScFact      'distance from lhs pixel to start of drawing in pixels
-            TestValueY = (0 - MinY) * ScFact
-            CentreMark(myPen1, PictureBox2, e.Graphics, TestValueX, TestValueY, Dr)
+            XPos = (0 - MinX) * ScFact      'distance from lhs pixel to start of drawing in pixels
+            YPos = (0 - MinY) * ScFact
+            CentreMark(myPen1, PictureBox2, e.Graphics, XPos, YPos, Dr)
             For Rowi = 1 To RowCount - 1    'loop for all rows except last which should be empty
                 If IsDBNull(FrOuterCamberDataGridView.Item(0, Rowi - 1).Value) OrElse IsDBNull(FrOuterCamberDataGridView.Item(1, Rowi - 1).Value) Then Continue For
-                TestValueX = (FrOuterCamberDataGridView.Item(0, Rowi - 1).Value - MinX) * ScFact
-                TestValueY = (FrOuterCamberDataGridView.Item(1, Rowi - 1).Value - MinY) * ScFact
-                Cross(myPen1, PictureBox2, e.Graphics, TestValueX, TestValueY, Dr)
+                XPos = (FrOuterCamberDataGridView.Item(0, Rowi - 1).Value - MinX) * ScFact
+                YPos = (FrOuterCamberDataGridView.Item(1, Rowi - 1).Value - MinY) * ScFact
+                Cross(myPen1, PictureBox2, e.Graphics, XPos, YPos, Dr)
             Next
         End If
     End Sub

@@ -27,18 +27,18 @@ Public Class RRrInnerCamb
         Dim SuspID As Integer = CInt(Main.RrSuspensionBindingSource.Current("SuspID")) 'Suspension ID
         ' Move to this record in the binding source and datarow.
         Dim i As Integer
-        Dim Rowi As RCCarDataSet.RrSuspensionRow
+        Dim SuspRow As RCCarDataSet.RrSuspensionRow
         i = 0
         RrSuspensionBindingSource.MoveFirst()  ' Move to the first record
-        Rowi = RCCarDataSet.RrSuspension.Item(i)
+        SuspRow = RCCarDataSet.RrSuspension.Item(i)
         ' The binding source position and index i move together so that, when the loop ends, the
         ' current suspension is the one chosen on Main. The child binding source follows the
         ' RrSuspension_RrInnerCamber relation, so the grid then shows only that suspension's
         ' positions.
-        Do While Not (Rowi.SuspID = SuspID)
+        Do While Not (SuspRow.SuspID = SuspID)
             RrSuspensionBindingSource.MoveNext()
             i = i + 1
-            Rowi = RCCarDataSet.RrSuspension.Item(i)
+            SuspRow = RCCarDataSet.RrSuspension.Item(i)
         Loop
         ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
         ' given its binding source here, after Fill, and not in InitializeComponent.
@@ -127,8 +127,8 @@ Public Class RRrInnerCamb
         ' Margin around the drawing
         X = CInt(Int(0.1 * XPictSize))
 
-        Dim Factorx As Double
-        Dim Factory As Double
+        Dim XScFact As Double
+        Dim YScFact As Double
 
         ' Loop through the Data Grid View to Obtain the extreme values
         Dim hOmin As Single = 0
@@ -166,13 +166,13 @@ Public Class RRrInnerCamb
             ScFact = 1
         Else
             ' Calculate maximum scale factor respectively in vertical and horizontal direction 
-            Factorx = (XPictSize - 2 * X) / (hOmax - hOmin)
-            Factory = (YPictSize - 2 * X) / (vOmax - vOmin)
+            XScFact = (XPictSize - 2 * X) / (hOmax - hOmin)
+            YScFact = (YPictSize - 2 * X) / (vOmax - vOmin)
 
-            ' Take the smaller factorx ... factory as the final Scale factor
-            If Factorx > Factory Then
-                ScFact = CInt(Factory)
-            Else : ScFact = CInt(Factorx)
+            ' Take the smaller XScFact ... YScFact as the final Scale factor
+            If XScFact > YScFact Then
+                ScFact = CInt(YScFact)
+            Else : ScFact = CInt(XScFact)
             End If
         End If
 
@@ -247,7 +247,7 @@ Public Class RRrInnerCamb
     End Sub
 
     ' You need this even though you do nothing with the data error
-    Private Sub FrInnerCamberDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles RrInnerCamberDataGridView.DataError
+    Private Sub RrInnerCamberDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles RrInnerCamberDataGridView.DataError
 
     End Sub
 

@@ -87,7 +87,6 @@ Public Class RrHingePinShim
     End Sub
     Private Sub PictureBox2_Paint(ByVal sender As System.Object, _
                     ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox2.Paint
-        Dim i As Integer
         Dim g As Graphics
         Dim m As System.Drawing.Drawing2D.Matrix
         Dim Row, RowCount As Integer
@@ -99,8 +98,8 @@ Public Class RrHingePinShim
             g = e.Graphics
             XPictSize = PictureBox2.Width
             YPictSize = PictureBox2.Height
-            Dim B As Integer = Int(0.1 * XPictSize)
-            Dim XPic, XPict, YPic, YPict As Integer
+            Dim PlotMargin As Integer = Int(0.1 * XPictSize)
+            Dim XOrigin, XPos, YOrigin, YPos As Integer
             Dim Max, Min, CurVal As Single
             ' Starting at 0 keeps the zero position inside the scaled range.
             Min = 0
@@ -119,31 +118,31 @@ Public Class RrHingePinShim
             If RowCount <= 1 Then
                 ScFact = 1
             Else
-                ' Integer scale: a 150 box gives B = 15 and 120 pixels, so shims 0 and 0.7 give
+                ' Integer scale: a 150 box gives PlotMargin = 15 and 120 pixels, so shims 0 and 0.7 give
                 ' 171.
-                ScFact = (YPictSize - 2 * B) / (Max - Min)
+                ScFact = (YPictSize - 2 * PlotMargin) / (Max - Min)
             End If
-            XPic = B
-            YPic = YPictSize - B
+            XOrigin = PlotMargin
+            YOrigin = YPictSize - PlotMargin
             ' Flips Y so larger shims draw higher, with the origin at the bottom-left margin.
-            m = New System.Drawing.Drawing2D.Matrix(1, 0, 0, -1, XPic, YPic)
+            m = New System.Drawing.Drawing2D.Matrix(1, 0, 0, -1, XOrigin, YOrigin)
             g.Transform = m
             m.Dispose()
             myPen1.Width = 1
             If RowCount <= 1 Then
-                XPict = Int(XPictSize - 2 * B) / 2
-                YPict = Int(YPictSize - 2 * B) / 2
-                CentreMark(myPen1, PictureBox2, e.Graphics, XPict, YPict, D)
+                XPos = Int(XPictSize - 2 * PlotMargin) / 2
+                YPos = Int(YPictSize - 2 * PlotMargin) / 2
+                CentreMark(myPen1, PictureBox2, e.Graphics, XPos, YPos, D)
             Else
-                XPict = Int(XPictSize - 2 * B) / 2
+                XPos = Int(XPictSize - 2 * PlotMargin) / 2
                 ' Circled mark at the zero-shim position, with a cross at each shim.
-                YPict = -Min * ScFact
-                CentreMark(myPen1, PictureBox2, e.Graphics, XPict, YPict, D)
+                YPos = -Min * ScFact
+                CentreMark(myPen1, PictureBox2, e.Graphics, XPos, YPos, D)
                 For Row = 1 To RowCount - 1
                     If IsDBNull(.Item(0, Row - 1).Value) Then Continue For
-                    XPict = Int(XPictSize - 2 * B) / 2
-                    YPict = (.Item(0, Row - 1).Value - Min) * ScFact
-                    Cross(myPen1, PictureBox2, e.Graphics, XPict, YPict, D)
+                    XPos = Int(XPictSize - 2 * PlotMargin) / 2
+                    YPos = (.Item(0, Row - 1).Value - Min) * ScFact
+                    Cross(myPen1, PictureBox2, e.Graphics, XPos, YPos, D)
                 Next Row
             End If
         End With

@@ -153,8 +153,8 @@ Public Class RrOuterCamb
         YPos = YPictSize - Bord
         ' Flips Y so that up is positive and puts the origin Bord in from the bottom left, (15,
         ' 135) for a 150 box.
-        Dim Mn As New Drawing2D.Matrix(1, 0, 0, -1, XPos, YPos)
-        myG.Transform = Mn
+        Dim myMatrix As New Drawing2D.Matrix(1, 0, 0, -1, XPos, YPos)
+        myG.Transform = myMatrix
         myPen1.Width = 1 'Set line width
 
         If RowN <= 1 Then
@@ -222,7 +222,7 @@ Public Class RrOuterCamb
     ''' <summary>
     ''' An empty handler stops the grid showing its default error dialog.
     ''' </summary>
-    Private Sub FrOuterCamberDataGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles RrOuterCamberDataGridView.DataError
+    Private Sub RrOuterCamberDataGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles RrOuterCamberDataGridView.DataError
 
     End Sub
 
