@@ -314,10 +314,10 @@ Partial Friend Class Main
 		Dim FrArmAngle As Single
         FrArmAngle = CSng(tboxFrArmAngle.Text)
 		
-		Dim MVx As Double
+		Dim FrX4Old As Double
 		Dim FrAc(3) As Double, FrLSx As Double
 		
-		MVx = FrX4
+		FrX4Old = FrX4
         FrAc = CircleLineIntersect(FrX1, FrY1a, FrLArm, 0, FrY4)
 		
 		' Of the two crossings of the arm circle with the horizontal line at Y4, the larger X is
@@ -331,7 +331,7 @@ Partial Friend Class Main
 		' Each outer connect point and X7 move by the same X offset the king pin just moved, so
 		' they stay fixed relative to it. Example: old X4 60 and new X4 58 give FrLSx 2, so every
 		' X3 loses 2.
-		FrLSx = MVx - FrX4
+		FrLSx = FrX4Old - FrX4
 		
 		For J = 0 To noFrOCPos - 1
 			FrX3Y3(0, J) = FrX3Y3(0, J) - FrLSx
@@ -459,9 +459,9 @@ Partial Friend Class Main
         RrArmAngle = CSng(tboxRrArmAngle.Text)
 		
 		Dim RrAc(3) As Double, RrLSx As Double
-		Dim MVx As Double
+		Dim RrX4Old As Double
 		
-		MVx = RrX4
+		RrX4Old = RrX4
 		RrAc = CircleLineIntersect(RrX1, RrY1a, RrLArm, 0, RrY4)
 		
 		If RrAc(0) > RrAc(1) Then
@@ -470,7 +470,7 @@ Partial Friend Class Main
 			RrX4 = RrAc(1)
 		End If
 		
-		RrLSx = MVx - RrX4
+		RrLSx = RrX4Old - RrX4
 		
 		For J = 0 To noRrOCPos - 1
 			RrX3Y3(0, J) = RrX3Y3(0, J) - RrLSx

@@ -110,8 +110,6 @@ Partial Class Main
     End Sub
 
     Private Sub btnVariable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVariable.Click
-        Dim g As Graphics = picboxModel.CreateGraphics
-        g.Dispose()
         booDraw = False
         ' With booDraw False and booImage True, the next paint shows the resource image instead of
         ' the suspension drawing.
@@ -241,18 +239,18 @@ Partial Class Main
             Camb = RrCamb
             RideHght = CType(RrRideHght, Single)
         End If
-        Dim ScFact2 As Double
-        Dim ScFact3 As Double
+        Dim XScFact As Double
+        Dim YScFact As Double
         ' The scale is the smaller of two fits, half the car width across and one tyre diameter
         ' up. For example, a 400 x 300 box gives Border 40, so CarWidth 200 gives 320 / 100 = 3.2
         ' and TDia 60 gives 220 / 60 = 3.67, and 3.2 is used. A zero width or diameter makes that
         ' ratio infinite, so the other one is chosen.
-        ScFact2 = (XPictSize - 2 * Border) / (CarWidth / 2)
-        ScFact3 = (YPictSize - 2 * Border) / TDia
-        If ScFact2 > ScFact3 Then
-            ScFact = CType(ScFact3, Single)
+        XScFact = (XPictSize - 2 * Border) / (CarWidth / 2)
+        YScFact = (YPictSize - 2 * Border) / TDia
+        If XScFact > YScFact Then
+            ScFact = CType(YScFact, Single)
         Else
-            ScFact = CType(ScFact2, Single)
+            ScFact = CType(XScFact, Single)
         End If
         Dim W, H As Integer
         W = Border
@@ -296,16 +294,16 @@ Partial Class Main
         XPictSize = picboxFront.Width
         YPictSize = picboxFront.Height
         Dim Border As Integer = CInt(Int(0.1 * XPictSize))
-        Dim ScFact2 As Double
-        Dim ScFact3 As Double
-        ScFact2 = (XPictSize - 2 * Border) / (CarWidth / 2)
+        Dim XScFact As Double
+        Dim YScFact As Double
+        XScFact = (XPictSize - 2 * Border) / (CarWidth / 2)
         ' The vertical fit leaves 2.5 borders, 1.5 of them below the ground line, which matches
         ' the 1.5 * Border offset used for FrY0.
-        ScFact3 = (YPictSize - 2.5 * Border) / FrTDia
-        If ScFact2 > ScFact3 Then
-            FrScFact = CType(ScFact3, Single)
+        YScFact = (YPictSize - 2.5 * Border) / FrTDia
+        If XScFact > YScFact Then
+            FrScFact = CType(YScFact, Single)
         Else
-            FrScFact = CType(ScFact2, Single)
+            FrScFact = CType(XScFact, Single)
         End If
         FrX0 = Border
         FrY0 = CInt(YPictSize - ((1.5 * Border + FrScFact * FrRideHght)))
@@ -336,19 +334,18 @@ Partial Class Main
     Private Sub picboxRear_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles picboxRear.Paint
         Dim g As Graphics = e.Graphics
         e.Graphics.SmoothingMode = SmoothingMode.HighQuality
-        Dim Redbrush As New HatchBrush(HatchStyle.ForwardDiagonal, Color.Green, Color.White)
         D = 2
         XPictSize = picboxRear.Width
         YPictSize = picboxRear.Height
         Dim Border As Integer = CInt(Int(0.1 * XPictSize))
-        Dim ScFact2 As Double
-        Dim ScFact3 As Double
-        ScFact2 = (XPictSize - 2 * Border) / (CarWidth / 2)
-        ScFact3 = (YPictSize - 2.5 * Border) / RrTDia
-        If ScFact2 > ScFact3 Then
-            RrScFact = CType(ScFact3, Single)
+        Dim XScFact As Double
+        Dim YScFact As Double
+        XScFact = (XPictSize - 2 * Border) / (CarWidth / 2)
+        YScFact = (YPictSize - 2.5 * Border) / RrTDia
+        If XScFact > YScFact Then
+            RrScFact = CType(YScFact, Single)
         Else
-            RrScFact = CType(ScFact2, Single)
+            RrScFact = CType(XScFact, Single)
         End If
         RrX0 = Border
         RrY0 = CInt(YPictSize - (1.5 * Border + RrScFact * RrRideHght))
@@ -369,7 +366,6 @@ Partial Class Main
             SuspDraw(myPen1, picboxRear, g, noRrHPPos, CType(RrX1, Single), RrY1, noRrICPos, RrX2Y2, noRrOCPos, RrX3Y3, RrX4, RrY4, RrX5, RrY5, RrX6, RrY6, RrX7, RrY7, RrX8, RrY8, RrScFact)
             RCMark(myPen2, picboxRear, e.Graphics, 0, CInt(RrRollCentreY), CInt(D * 1.5), RrScFact)
         End If
-        Redbrush.Dispose()
     End Sub
     ''' <summary>
     ''' This draws the chassis section rotated by Angle degrees about the point XChassI, YChassI,
@@ -394,10 +390,10 @@ Partial Class Main
     ''' centreline from the strip up to tyre height.
     ''' </summary>
     Sub GroundDraw(ByVal Pic As System.Windows.Forms.PictureBox, ByVal g As Graphics, ByVal XSize As Integer, ByVal BWidth As Integer, ByVal RH As Single, ByVal TD As Single, ByVal Scale As Single)
-        Dim Redbrush As New HatchBrush(HatchStyle.ForwardDiagonal, Color.Green, Color.White)
+        Dim GroundBrush As New HatchBrush(HatchStyle.ForwardDiagonal, Color.Green, Color.White)
         Dim XWidth As Integer = XSize - BWidth
         'draw ground
-        g.FillRectangle(Redbrush, 0, -(RH + 15) * Scale, XWidth, 15 * Scale)
+        g.FillRectangle(GroundBrush, 0, -(RH + 15) * Scale, XWidth, 15 * Scale)
         g.DrawLine(myPen2, 0, -RH * Scale, XWidth, -RH * Scale)
         myPen1.Color = Color.Red
         myPen1.DashPattern = New Single() {20.0F, 10.0F, 5.0F, 10.0F}
@@ -405,13 +401,13 @@ Partial Class Main
         ' Setting DashPattern switches the pen to a custom dash style. Resetting it here keeps
         ' later lines drawn with myPen1 solid, though the pen stays red.
         myPen1.DashStyle = Drawing2D.DashStyle.Solid
-        Redbrush.Dispose()
+        GroundBrush.Dispose()
     End Sub
     ''' <summary>
     ''' This draws the level chassis section and the ground. The ground part matches GroundDraw.
     ''' </summary>
     Sub ChassisDraw(ByVal Pic As System.Windows.Forms.PictureBox, ByVal g As Graphics, ByVal XSize As Integer, ByVal BWidth As Integer, ByVal RH As Single, ByVal TD As Single, ByVal Scale As Single)
-        Dim Redbrush As New HatchBrush(HatchStyle.ForwardDiagonal, Color.Green, Color.White)
+        Dim GroundBrush As New HatchBrush(HatchStyle.ForwardDiagonal, Color.Green, Color.White)
         Dim XWidth As Integer = XSize - BWidth
         'Draw cross section of chassis
         myPen3.Width = ChassThk * Scale
@@ -419,13 +415,13 @@ Partial Class Main
         ' from y = 0 to ChassThk.
         g.DrawLine(myPen3, 0, Scale * ChassThk / 2, Scale * ChassWidth / 2, Scale * ChassThk / 2)
         'draw ground
-        g.FillRectangle(Redbrush, 0, -(RH + 15) * Scale, XWidth, 15 * Scale)
+        g.FillRectangle(GroundBrush, 0, -(RH + 15) * Scale, XWidth, 15 * Scale)
         g.DrawLine(myPen2, 0, -RH * Scale, XWidth, -RH * Scale)
         myPen1.Color = Color.Red
         myPen1.DashPattern = New Single() {20.0F, 10.0F, 5.0F, 10.0F}
         g.DrawLine(myPen1, 0, -(RH + 15) * Scale, 0, TD * Scale)
         myPen1.DashStyle = Drawing2D.DashStyle.Solid
-        Redbrush.Dispose()
+        GroundBrush.Dispose()
     End Sub
     Sub SuspDrawAnimate(ByVal MyPen As Pen, ByVal pic As PictureBox, ByVal g As Graphics, ByVal X1 As Single, ByVal Y1 As Single, ByVal X2 As Single, ByVal Y2 As Single, ByVal X3 As Single, ByVal Y3 As Single, ByVal X4 As Double, ByVal Y4 As Double, ByVal X5 As Double, ByVal Y5 As Double, ByVal X6 As Double, ByVal Y6 As Double, ByVal X7 As Double, ByVal Y7 As Double, ByVal X8 As Double, ByVal Y8 As Double, ByVal Scale As Single)
         'suspension picturebox

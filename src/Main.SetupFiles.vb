@@ -16,8 +16,8 @@ Partial Friend Class Main
     ''' </summary>
     Private Sub btnLoadSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadSetup.Click
         Dim d As Integer
-        Dim appdata As String
-        Dim string1() As String
+        Dim ChassName As String
+        Dim Fields() As String
         Dim myStream As System.IO.StreamReader = Nothing
         Dim linestr As String
         Dim records As Integer
@@ -33,12 +33,12 @@ Partial Friend Class Main
                 If myStream IsNot Nothing Then
                     ' Insert code to read the stream contents. ie. isn't Nothing
                     linestr = myStream.ReadLine() 'Get Car Name for sht2
-                    string1 = Split(linestr, ",")
-                    appdata = string1(0)
+                    Fields = Split(linestr, ",")
+                    ChassName = Fields(0)
                     ' Implicit string-to-Integer conversion: a non-numeric ID or a missing comma
                     ' throws here. Only the ID is used to find the chassis; the saved name is not
                     ' read back.
-                    NewChassID = string1(1)
+                    NewChassID = Fields(1)
                     'Position ChassisBindingSource on the saved chassis
                     records = ChassisBindingSource.Count
                     ChassisBindingSource.MoveFirst()
@@ -58,19 +58,19 @@ Partial Friend Class Main
 
                     'get front values line by line and assing values to controls
                     linestr = myStream.ReadLine() ' Read the first line from the file and write it the textbox.
-                    string1 = Split(linestr, ",")
-                    tboxFrRHght.Text = string1(0)
-                    tboxFrCamber.Text = string1(1)
-                    tboxFrTDia.Text = string1(2)
-                    tboxFrTWidth.Text = string1(3)
+                    Fields = Split(linestr, ",")
+                    tboxFrRHght.Text = Fields(0)
+                    tboxFrCamber.Text = Fields(1)
+                    tboxFrTDia.Text = Fields(2)
+                    tboxFrTWidth.Text = Fields(3)
 
                     linestr = myStream.ReadLine() 'get front upright pos values
-                    string1 = Split(linestr, ",")
+                    Fields = Split(linestr, ",")
                     ' These positions index the second dimension of the arrays below; a value
                     ' outside that dimension throws there.
-                    FrHPPos = string1(0)
-                    FrICPos = string1(1)
-                    FrOCPos = string1(2)
+                    FrHPPos = Fields(0)
+                    FrICPos = Fields(1)
+                    FrOCPos = Fields(2)
 
                     'Clear Arrays and then assign linked values
                     Array.Clear(FrY1, 4, 4)
@@ -82,17 +82,17 @@ Partial Friend Class Main
 
                     'get rear values line by line and assing values to controls
                     linestr = myStream.ReadLine() ' Read the first line from the file and write it the textbox.
-                    string1 = Split(linestr, ",")
-                    tboxRrRHght.Text = string1(0)
-                    tboxRrCamber.Text = string1(1)
-                    tboxRrTDia.Text = string1(2)
-                    tboxRrTWidth.Text = string1(3)
+                    Fields = Split(linestr, ",")
+                    tboxRrRHght.Text = Fields(0)
+                    tboxRrCamber.Text = Fields(1)
+                    tboxRrTDia.Text = Fields(2)
+                    tboxRrTWidth.Text = Fields(3)
 
                     linestr = myStream.ReadLine() 'get rear upright pos values
-                    string1 = Split(linestr, ",")
-                    RrHPPos = string1(0)
-                    RrICPos = string1(1)
-                    RrOCPos = string1(2)
+                    Fields = Split(linestr, ",")
+                    RrHPPos = Fields(0)
+                    RrICPos = Fields(1)
+                    RrOCPos = Fields(2)
 
                     'Clear Arrays and then assign linked values
                     Array.Clear(RrY1, 4, 4)
