@@ -207,38 +207,38 @@ Partial Class Main
                             "This action is not reversible", MsgBoxStyle.YesNo, "Delete Model"))
             Case vbYes
                 ChassID = CType(ChassisBindingSource.Current("ChassisID"), Int32)
-                Dim causChss As RCCarDataSet.ChassisRow = RCCarDataSet.Chassis.FindByChassisID(ChassID)
+                Dim ChassRow As RCCarDataSet.ChassisRow = RCCarDataSet.Chassis.FindByChassisID(ChassID)
 
                 ' Child rows are deleted and written back before their parent row, so no stored
                 ' row is left referring to a deleted parent. Each table is filled again after
                 ' Update so the data set matches the database. GetChildRows returns an array, so
                 ' the loop walks the rows found before any deletion.
-                For Each FrSuspRow As RCCarDataSet.FrSuspensionRow In causChss.GetChildRows("Chassis_FrSuspension")
-                    Dim FrPinN As RCCarDataSet.FrHingePinShimRow()
-                    Dim cusFrPinN As RCCarDataSet.FrHingePinShimRow
-                    FrPinN = FrSuspRow.GetChildRows("FrSuspension_FrHingePinShim")
-                    For Each cusFrPinN In FrPinN
-                        cusFrPinN.Delete()
+                For Each FrSuspRow As RCCarDataSet.FrSuspensionRow In ChassRow.GetChildRows("Chassis_FrSuspension")
+                    Dim FrPinRows As RCCarDataSet.FrHingePinShimRow()
+                    Dim FrPinRow As RCCarDataSet.FrHingePinShimRow
+                    FrPinRows = FrSuspRow.GetChildRows("FrSuspension_FrHingePinShim")
+                    For Each FrPinRow In FrPinRows
+                        FrPinRow.Delete()
                     Next
                     FrHingePinShimBindingSource.EndEdit()
                     FrHingePinShimTableAdapter.Update(RCCarDataSet.FrHingePinShim)
                     FrHingePinShimTableAdapter.Fill(RCCarDataSet.FrHingePinShim)
 
-                    Dim FrInnerC As RCCarDataSet.FrInnerCamberRow()
-                    Dim cusFrInnerC As RCCarDataSet.FrInnerCamberRow
-                    FrInnerC = FrSuspRow.GetChildRows("FrSuspension_FrInnerCamber")
-                    For Each cusFrInnerC In FrInnerC
-                        cusFrInnerC.Delete()
+                    Dim FrInnerCRows As RCCarDataSet.FrInnerCamberRow()
+                    Dim FrInnerCRow As RCCarDataSet.FrInnerCamberRow
+                    FrInnerCRows = FrSuspRow.GetChildRows("FrSuspension_FrInnerCamber")
+                    For Each FrInnerCRow In FrInnerCRows
+                        FrInnerCRow.Delete()
                     Next
                     FrInnerCamberBindingSource.EndEdit()
                     FrInnerCamberTableAdapter.Update(RCCarDataSet.FrInnerCamber)
                     FrInnerCamberTableAdapter.Fill(RCCarDataSet.FrInnerCamber)
 
-                    Dim FrOuterC As RCCarDataSet.FrOuterCamberRow()
-                    Dim cusFrOuterC As RCCarDataSet.FrOuterCamberRow
-                    FrOuterC = FrSuspRow.GetChildRows("FrSuspension_FrOuterCamber")
-                    For Each cusFrOuterC In FrOuterC
-                        cusFrOuterC.Delete()
+                    Dim FrOuterCRows As RCCarDataSet.FrOuterCamberRow()
+                    Dim FrOuterCRow As RCCarDataSet.FrOuterCamberRow
+                    FrOuterCRows = FrSuspRow.GetChildRows("FrSuspension_FrOuterCamber")
+                    For Each FrOuterCRow In FrOuterCRows
+                        FrOuterCRow.Delete()
                     Next
                     FrOuterCamberBindingSource.EndEdit()
                     FrOuterCamberTableAdapter.Update(RCCarDataSet.FrOuterCamber)
@@ -250,32 +250,32 @@ Partial Class Main
                     FrSuspensionTableAdapter.Fill(RCCarDataSet.FrSuspension)
                 Next
 
-                For Each RrSuspRow As RCCarDataSet.RrSuspensionRow In causChss.GetChildRows("Chassis_RrSuspension")
-                    Dim RrPinN As RCCarDataSet.RrHingePinShimRow()
-                    Dim cusRrPinN As RCCarDataSet.RrHingePinShimRow
-                    RrPinN = RrSuspRow.GetChildRows("RrSuspension_RrHingePinShim")
-                    For Each cusRrPinN In RrPinN
-                        cusRrPinN.Delete()
+                For Each RrSuspRow As RCCarDataSet.RrSuspensionRow In ChassRow.GetChildRows("Chassis_RrSuspension")
+                    Dim RrPinRows As RCCarDataSet.RrHingePinShimRow()
+                    Dim RrPinRow As RCCarDataSet.RrHingePinShimRow
+                    RrPinRows = RrSuspRow.GetChildRows("RrSuspension_RrHingePinShim")
+                    For Each RrPinRow In RrPinRows
+                        RrPinRow.Delete()
                     Next
                     RrHingePinShimBindingSource.EndEdit()
                     RrHingePinShimTableAdapter.Update(RCCarDataSet.RrHingePinShim)
                     RrHingePinShimTableAdapter.Fill(RCCarDataSet.RrHingePinShim)
 
-                    Dim RrInnerC As RCCarDataSet.RrInnerCamberRow()
-                    Dim cusRrInnerC As RCCarDataSet.RrInnerCamberRow
-                    RrInnerC = RrSuspRow.GetChildRows("RrSuspension_RrInnerCamber")
-                    For Each cusRrInnerC In RrInnerC
-                        cusRrInnerC.Delete()
+                    Dim RrInnerCRows As RCCarDataSet.RrInnerCamberRow()
+                    Dim RrInnerCRow As RCCarDataSet.RrInnerCamberRow
+                    RrInnerCRows = RrSuspRow.GetChildRows("RrSuspension_RrInnerCamber")
+                    For Each RrInnerCRow In RrInnerCRows
+                        RrInnerCRow.Delete()
                     Next
                     RrInnerCamberBindingSource.EndEdit()
                     RrInnerCamberTableAdapter.Update(RCCarDataSet.RrInnerCamber)
                     RrInnerCamberTableAdapter.Fill(RCCarDataSet.RrInnerCamber)
 
-                    Dim RrOuterC As RCCarDataSet.RrOuterCamberRow()
-                    Dim cusRrOuterC As RCCarDataSet.RrOuterCamberRow
-                    RrOuterC = RrSuspRow.GetChildRows("RrSuspension_RrOuterCamber")
-                    For Each cusRrOuterC In RrOuterC
-                        cusRrOuterC.Delete()
+                    Dim RrOuterCRows As RCCarDataSet.RrOuterCamberRow()
+                    Dim RrOuterCRow As RCCarDataSet.RrOuterCamberRow
+                    RrOuterCRows = RrSuspRow.GetChildRows("RrSuspension_RrOuterCamber")
+                    For Each RrOuterCRow In RrOuterCRows
+                        RrOuterCRow.Delete()
                     Next
                     RrOuterCamberBindingSource.EndEdit()
                     RrOuterCamberTableAdapter.Update(RCCarDataSet.RrOuterCamber)
@@ -288,7 +288,7 @@ Partial Class Main
                 Next
                 ' The chassis row goes last, after all its suspension rows have been stored as
                 ' deleted.
-                causChss.Delete()
+                ChassRow.Delete()
                 ChassisBindingSource.EndEdit()
                 ChassisTableAdapter.Update(RCCarDataSet.Chassis)
         End Select

@@ -622,34 +622,34 @@ Partial Friend Class Main
     Private Sub RotateTrans(ByVal xc As Double, ByVal yc As Double, _
             ByVal rot As Double, ByRef x As Double, ByRef y As Double)
 
-        Dim dis As Double
-        Dim Gradient As Double
+        Dim Radius As Double
+        Dim PointAngle As Double
 
         ' Atan only returns -90..90 degrees, so a point left of the centre gets 180 added to
-        ' recover its full angle. A point within 0.0001 horizontally of the centre is given a
-        ' gradient of 90 above the centre and -90 below it, which avoids dividing by a near-zero dx.
+        ' recover its full angle. A point within 0.0001 horizontally of the centre is given an
+        ' angle of 90 above the centre and -90 below it, which avoids dividing by a near-zero dx.
         If xc > x Then
             If Math.Abs(xc - x) < 0.0001 Then
-                Gradient = 90 * Math.Sign(y - yc)
+                PointAngle = 90 * Math.Sign(y - yc)
             Else
-                Gradient = 180 + System.Math.Atan((y - yc) / (x - xc)) * _
+                PointAngle = 180 + System.Math.Atan((y - yc) / (x - xc)) * _
                 180 / System.Math.PI
             End If
         Else
             If Math.Abs(xc - x) < 0.0001 Then
-                Gradient = 90 * Math.Sign(y - yc)
+                PointAngle = 90 * Math.Sign(y - yc)
             Else
-                Gradient = System.Math.Atan((y - yc) / (x - xc)) * 180 / _
+                PointAngle = System.Math.Atan((y - yc) / (x - xc)) * 180 / _
                 System.Math.PI
             End If
         End If
         ' The radius is kept, so repeated rotations move a point only along its circle about the
         ' centre.
-        dis = System.Math.Sqrt((y - yc) ^ 2 + (x - xc) ^ 2)
+        Radius = System.Math.Sqrt((y - yc) ^ 2 + (x - xc) ^ 2)
 
-        x = dis * System.Math.Cos((Gradient + rot) * System.Math.PI / _
+        x = Radius * System.Math.Cos((PointAngle + rot) * System.Math.PI / _
         180) + xc
-        y = dis * System.Math.Sin((Gradient + rot) * System.Math.PI / _
+        y = Radius * System.Math.Sin((PointAngle + rot) * System.Math.PI / _
         180) + yc
     End Sub
 
