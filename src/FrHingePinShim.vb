@@ -10,7 +10,7 @@ Public Class FrHingePinShim
     Dim myPen1, myPen2, myPen3 As New Pen(Color.Black)
 
     Private Sub FrHingePinShim_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim X As RCCarDataSet.FrSuspensionRow
+        Dim SuspRow As RCCarDataSet.FrSuspensionRow
         Dim FrSuspnId As Integer
         Dim ListPosn As Integer
 
@@ -23,15 +23,15 @@ Public Class FrHingePinShim
 
         ListPosn = 0
         FrSuspensionBindingSource.MoveFirst()
-        X = Me.RCCarDataSet.FrSuspension(ListPosn)
+        SuspRow = Me.RCCarDataSet.FrSuspension(ListPosn)
 
         ' Steps FrSuspensionBindingSource along with the row index until it reaches the suspension
         ' selected on Main, so the shim grid, bound through the FrSuspension_FrHingePinShim
         ' relation, shows only that suspension's shims.
-        Do Until X.SuspID = FrSuspnId
+        Do Until SuspRow.SuspID = FrSuspnId
             FrSuspensionBindingSource.MoveNext()
             ListPosn = ListPosn + 1
-            X = Me.RCCarDataSet.FrSuspension(ListPosn)
+            SuspRow = Me.RCCarDataSet.FrSuspension(ListPosn)
         Loop
         ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
         ' given its binding source here, after Fill, and not in InitializeComponent.
@@ -40,7 +40,6 @@ Public Class FrHingePinShim
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim NumShims As Integer
-        Dim rc As Integer
 
         ' Counts only the shims of the current suspension, and more than 3 blocks the save and
         ' leaves the form open.
@@ -54,7 +53,7 @@ Public Class FrHingePinShim
                 ' The grid's empty new row, when it is current, is dropped rather than stored.
                 If Me.FrHingePinShimDataGridView.CurrentRow.IsNewRow Then Me.FrSuspensionFrHingePinShimBindingSource.CancelEdit()
                 Me.FrSuspensionFrHingePinShimBindingSource.EndEdit()
-                rc = Me.FrHingePinShimTableAdapter.Update(Me.RCCarDataSet)
+                Me.FrHingePinShimTableAdapter.Update(Me.RCCarDataSet)
 
                 ' Refills Main's copy of the shim table so that it shows the saved rows.
                 Main.FrHingePinShimTableAdapter.Fill(Main.RCCarDataSet.FrHingePinShim)

@@ -16,16 +16,16 @@ Public Class FrOuterCamb
 
         MyCurrentSuspID = Main.FrSuspensionBindingSource.Current("SuspID")
 
-        Dim RowCount As Integer = 0
+        Dim RowIndex As Integer = 0
         FrSuspensionBindingSource.MoveFirst()
-        Dim curRecord As RCCarDataSet.FrSuspensionRow = RCCarDataSet.FrSuspension(RowCount)
+        Dim curRecord As RCCarDataSet.FrSuspensionRow = RCCarDataSet.FrSuspension(RowIndex)
         ' Walks this form's suspension list to the row Main has selected, so the child
         ' FrOuterCamberBindingSource shows only that suspension's camber rows. That SuspID must
         ' exist here, and the binding order must match the table row order.
         While curRecord.SuspID <> MyCurrentSuspID
             FrSuspensionBindingSource.MoveNext()
-            RowCount += 1
-            curRecord = RCCarDataSet.FrSuspension(RowCount)
+            RowIndex += 1
+            curRecord = RCCarDataSet.FrSuspension(RowIndex)
         End While
         ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
         ' given its binding source here, after Fill, and not in InitializeComponent.
@@ -33,10 +33,10 @@ Public Class FrOuterCamb
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim Result As Integer
-        Result = Me.FrOuterCamberBindingSource.Count
+        Dim NumRows As Integer
+        NumRows = Me.FrOuterCamberBindingSource.Count
         ' Seven bound rows or fewer are saved. More are refused and the form stays open.
-        If Result > 7 Then
+        If NumRows > 7 Then
             MsgBox("You have exceeded the maximum number" + Chr(13) + "of Outer Camber Link Pivot positions allowed.!!!!" + Chr(13) + "Only 7 alternate positions are permitted." + Chr(13) + "Please delete the additional rows.", vbOKOnly, "Data Error")
             Exit Sub
         End If
@@ -49,7 +49,7 @@ Public Class FrOuterCamb
             ' Commits the pending grid edit so UpdateAll sees it.
             Me.FrOuterCamberBindingSource.EndEdit()
             ' Main refills its own copy afterwards so it sees the saved rows.
-            Dim temp1 As Integer = Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)
+            Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)
             Main.FrOuterCamberTableAdapter.Fill(Main.RCCarDataSet.FrOuterCamber)
         Else
             ' The Validate method can return a Boolean value that you can check

@@ -30,7 +30,7 @@ Partial Class RrHingePinShim
         Me.BtnDraw = New System.Windows.Forms.Button
         Me.RrHingePinShimDataGridView = New System.Windows.Forms.DataGridView
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
-        Me.RcCarDataSet = New RCRollCentreV162.RCCarDataSet
+        Me.RCCarDataSet = New RCRollCentreV162.RCCarDataSet
         Me.RrSuspensionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.RrSuspensionTableAdapter = New RCRollCentreV162.RCCarDataSetTableAdapters.RrSuspensionTableAdapter
         Me.TableAdapterManager = New RCRollCentreV162.RCCarDataSetTableAdapters.TableAdapterManager
@@ -39,7 +39,7 @@ Partial Class RrHingePinShim
         Me.ShimThkDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         CType(Me.RrHingePinShimDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RcCarDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RCCarDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RrSuspensionBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RrHingePinShimBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -111,15 +111,15 @@ Partial Class RrHingePinShim
         Me.PictureBox2.TabIndex = 7
         Me.PictureBox2.TabStop = False
         '
-        'RcCarDataSet
+        'RCCarDataSet
         '
-        Me.RcCarDataSet.DataSetName = "RCCarDataSet"
-        Me.RcCarDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.RCCarDataSet.DataSetName = "RCCarDataSet"
+        Me.RCCarDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'RrSuspensionBindingSource
         '
         Me.RrSuspensionBindingSource.DataMember = "RrSuspension"
-        Me.RrSuspensionBindingSource.DataSource = Me.RcCarDataSet
+        Me.RrSuspensionBindingSource.DataSource = Me.RCCarDataSet
         '
         'RrSuspensionTableAdapter
         '
@@ -171,7 +171,7 @@ Partial Class RrHingePinShim
         Me.Text = "Rear Hinge Pin Shims"
         CType(Me.RrHingePinShimDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RcCarDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RCCarDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RrSuspensionBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RrHingePinShimBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
@@ -185,7 +185,7 @@ Partial Class RrHingePinShim
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents BtnDraw As System.Windows.Forms.Button
     Friend WithEvents RrHingePinShimDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents RcCarDataSet As RCRollCentreV162.RCCarDataSet
+    Friend WithEvents RCCarDataSet As RCRollCentreV162.RCCarDataSet
     Friend WithEvents RrSuspensionBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents RrSuspensionTableAdapter As RCRollCentreV162.RCCarDataSetTableAdapters.RrSuspensionTableAdapter
     Friend WithEvents TableAdapterManager As RCRollCentreV162.RCCarDataSetTableAdapters.TableAdapterManager

@@ -11,23 +11,23 @@ Public Class RrHingePinShim
     Dim myPen3 As New Pen(Color.Black)
 
     Private Sub RrHingePinShim_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.RrHingePinShimTableAdapter.Fill(Me.RcCarDataSet.RrHingePinShim)
-        Me.RrSuspensionTableAdapter.Fill(Me.RcCarDataSet.RrSuspension)
+        Me.RrHingePinShimTableAdapter.Fill(Me.RCCarDataSet.RrHingePinShim)
+        Me.RrSuspensionTableAdapter.Fill(Me.RCCarDataSet.RrSuspension)
         lblChassisName.Text = "Rear Hinge Pin Shims for " & Main.cboxChassisName.Text
         Dim ID As Integer
         Dim i As Integer
-        Dim CurRow As RcCarDataSet.RrSuspensionRow
+        Dim CurRow As RCCarDataSet.RrSuspensionRow
         ID = Main.RrSuspensionBindingSource.Current("SuspID")
         i = 0
         RrSuspensionBindingSource.MoveFirst()
-        CurRow = RcCarDataSet.RrSuspension(i)
+        CurRow = RCCarDataSet.RrSuspension(i)
         ' Walks the parent binding source in step with the table index until it reaches the
         ' suspension selected on the main screen, so the shim grid shows only that suspension's
         ' rows. The ID must exist, or the index runs past the last row and throws.
         While (CurRow.SuspID <> ID)
             RrSuspensionBindingSource.MoveNext()
             i += 1
-            CurRow = RcCarDataSet.RrSuspension(i)
+            CurRow = RCCarDataSet.RrSuspension(i)
         End While
         ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
         ' given its binding source here, after Fill, and not in InitializeComponent.
@@ -53,7 +53,7 @@ Public Class RrHingePinShim
             If RrHingePinShimDataGridView.CurrentRow.IsNewRow Then RrHingePinShimBindingSource.CancelEdit()
             ' Commits the cell still being edited so UpdateAll writes it.
             RrHingePinShimBindingSource.EndEdit()
-            Dim RowsAffected As Integer = TableAdapterManager.UpdateAll(Me.RcCarDataSet)
+            TableAdapterManager.UpdateAll(Me.RCCarDataSet)
             ' Refills the main screen's shim table so it shows the saved rows.
             Main.RrHingePinShimTableAdapter.Fill(Main.RCCarDataSet.RrHingePinShim)
         Else
@@ -171,6 +171,6 @@ Public Class RrHingePinShim
     Private Sub RrSuspensionBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
         Me.RrSuspensionBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.RcCarDataSet)
+        Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)
     End Sub
 End Class

@@ -24,16 +24,16 @@ Public Class RrOuterCamb
         'based on the current SuspID in Main
         Dim ID As Integer = Main.RrSuspensionBindingSource.Current("SuspID")
         Dim RrPos As Integer = 0
-        Dim iRoW As RCCarDataSet.RrSuspensionRow
+        Dim SuspRow As RCCarDataSet.RrSuspensionRow
         Me.RrSuspensionBindingSource.MoveFirst()
-        iRoW = Me.RCCarDataSet.RrSuspension.Item(RrPos)
+        SuspRow = Me.RCCarDataSet.RrSuspension.Item(RrPos)
         ' The binding source is moved in step with the table index so that the grid shows the
         ' child rows of Main's current suspension. The ID must exist in RrSuspension, or Item runs
         ' past the last row.
-        Do While iRoW.SuspID <> ID
+        Do While SuspRow.SuspID <> ID
             Me.RrSuspensionBindingSource.MoveNext()
             RrPos += 1
-            iRoW = Me.RCCarDataSet.RrSuspension.Item(RrPos)
+            SuspRow = Me.RCCarDataSet.RrSuspension.Item(RrPos)
         Loop
         ' Under Mono a grid binds its columns to the fields of the list it is given, so it is
         ' given its binding source here, after Fill, and not in InitializeComponent.
@@ -56,7 +56,7 @@ Public Class RrOuterCamb
             If Me.RrOuterCamberDataGridView.CurrentRow.IsNewRow Then Me.RrOuterCamberBindingSource.CancelEdit()
             ' Commits any pending grid edit into the DataSet before UpdateAll writes it.
             Me.RrOuterCamberBindingSource.EndEdit()
-            Dim rowsAffected = Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)
+            Me.TableAdapterManager.UpdateAll(Me.RCCarDataSet)
             ' Refills Main's copy so that it sees the saved rows.
             Main.RrOuterCamberTableAdapter.Fill(Main.RCCarDataSet.RrOuterCamber)
         Else
@@ -77,14 +77,14 @@ Public Class RrOuterCamb
         RrOuterCamberDataGridView.CurrentRow.Selected = True
 
         'prompt for confirmation   
-        Dim i As System.Windows.Forms.DialogResult
-        i = MessageBox.Show("Are you sure you want to delete the selected row?", _
+        Dim Answer As System.Windows.Forms.DialogResult
+        Answer = MessageBox.Show("Are you sure you want to delete the selected row?", _
         "Delete Outer Camber Row?", MessageBoxButtons.YesNo, _
         MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, _
         MessageBoxOptions.DefaultDesktopOnly, False)
 
         ' The grid's empty new row holds no position, so there is nothing to remove there.
-        If i = Windows.Forms.DialogResult.Yes And Not Me.RrOuterCamberDataGridView.CurrentRow.IsNewRow Then
+        If Answer = Windows.Forms.DialogResult.Yes And Not Me.RrOuterCamberDataGridView.CurrentRow.IsNewRow Then
             Try
                 ' This removes the bound row from the DataSet only; it is written to the database
                 ' on Save and Exit.
